@@ -1,0 +1,4 @@
+Partial Public Class frmInformes
+    Inherits System.Windows.Forms.Form
+
+End Class
