@@ -1,0 +1,5 @@
+' SKELETON placeholder, to be replaced
+Public Class SplashScreen1
+    Inherits System.Windows.Forms.Form
+    
+End Class
