@@ -1,5 +1,7 @@
 Imports Xunit
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class ConexionTests
 
     ' La contraseña se guarda cifrada con el nombre de usuario; el login la recupera con UnEncryptStr.
