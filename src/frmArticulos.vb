@@ -210,9 +210,9 @@ Public Class frmArticulos
         If MsgBox("Realmente desea eliminar el articulo?", MsgBoxStyle.YesNoCancel + vbQuestion, Me.Text) = MsgBoxResult.Yes Then
             If Conexion.eliminarProducto(dgvArticulos.Item(0, dgvArticulos.CurrentRow.Index).Value) Then
                 MsgBox("Articulo eliminado correctamente", MsgBoxStyle.Information, Me.Text)
-                ' The name is read from column 1 of the current row before cargarForm reloads the
+                ' The name is read from column 2 of the current row before cargarForm reloads the
                 ' grid. Moving this after the reload would record a different row or fail.
-                Conexion.insertarhistorial("Elimino el Articulo (" & dgvArticulos.Item(1, dgvArticulos.CurrentRow.Index).Value & ")")
+                Conexion.insertarhistorial("Elimino el Articulo (" & dgvArticulos.Item(2, dgvArticulos.CurrentRow.Index).Value & ")")
                 cargarForm()
                 frmPrincipal.estadisticas()
             Else
@@ -226,7 +226,7 @@ Public Class frmArticulos
             If Conexion.eliminarProducto(dgvArticulos.Item(0, dgvArticulos.CurrentRow.Index).Value) Then
                 MsgBox("Articulo eliminado correctamente", MsgBoxStyle.Information, Me.Text)
                 ' The same order applies here: read the name before cargarForm replaces the rows.
-                Conexion.insertarhistorial("Elimino el Articulo (" & dgvArticulos.Item(1, dgvArticulos.CurrentRow.Index).Value & ")")
+                Conexion.insertarhistorial("Elimino el Articulo (" & dgvArticulos.Item(2, dgvArticulos.CurrentRow.Index).Value & ")")
                 cargarForm()
             Else
                 MsgBox("No se pudo eliminar el Articulo", MsgBoxStyle.Exclamation, Me.Text)
@@ -240,7 +240,7 @@ Public Class frmArticulos
         Usuario.filtro = ComboBox1.SelectedIndex
     End Sub
 
-    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
+    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click, ntsImprimir.Click
         ' The report grid already holds the current filtered list, so it is shown without
         ' reloading.
         frmInformeListadoArticulos.MdiParent = frmPrincipal

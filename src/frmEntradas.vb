@@ -40,7 +40,7 @@ Public Class frmEntradas
 
         ' Changing the index raises SelectedIndexChanged, which shows the matching input, stores
         ' the choice back and runs filtrar.
-        ComboBox1.SelectedIndex = Usuario.filtro
+        ComboBox1.SelectedIndex = If(Usuario.filtro < ComboBox1.Items.Count, Usuario.filtro, 0)
 
         lblInfo.Text = dgvArticulos.Rows.Count
 
@@ -145,7 +145,7 @@ Public Class frmEntradas
 
     End Sub
 
-    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
+    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click, ntsImprimir.Click
         ' The report grid already holds the current filtered rows.
         informeEntradas.MdiParent = frmPrincipal
         Me.Close()

@@ -79,7 +79,7 @@ Public Class frmEntradasArticulo
         ' The header and title are drawn after the rows; each row block starts at y 230, below the
         ' title at 170.
         Informes.crearEncabezado(documento, pagina)
-        documento.Graphics.DrawString("Entradas de " & nombreArticulo & "   Total: " & totalCompras - 1, _
+        documento.Graphics.DrawString("Entradas de " & nombreArticulo & "   Total: " & totalCompras, _
                   New Font("Lucida Bright", 15, FontStyle.Bold), _
                   Brushes.Black, 30, 170)
     End Sub
@@ -92,7 +92,7 @@ Public Class frmEntradasArticulo
             documento.Graphics.DrawString("Articulo No. " & dgvProductos(0, i).Value & "    Cod. Barras: " & dgvProductos(1, i).Value & "   Nombre: " & dgvProductos(2, i).Value, _
                   New Font("Lucida Bright", 9, FontStyle.Regular), _
                   Brushes.Black, 30, y)
-            documento.Graphics.DrawString("Tipo: " & dgvProductos(3, i).Value & "    Presentacion: " & dgvProductos(6, i).Value & "   Ubicacion: " & dgvProductos(9, i).Value, _
+            documento.Graphics.DrawString("Tipo: " & dgvProductos(3, i).Value & "    Presentacion: " & dgvProductos(7, i).Value & "   Ubicacion: " & dgvProductos(9, i).Value, _
                   New Font("Lucida Bright", 9, FontStyle.Regular), _
                   Brushes.Black, 30, y + 25)
             documento.Graphics.DrawString("Fecha de Entrada: " & dgvProductos(5, i).Value & "    Cantidad: " & dgvProductos(4, i).Value & "    Descripcion: " & dgvProductos(6, i).Value, _

@@ -115,7 +115,7 @@ Public Class frmEntradasPeriodo
         Dim fechaF As String = fechaFinal.Day & "/" & fechaFinal.Month & "/" & fechaFinal.Year
 
         ' This line is drawn at y 170, between the header and the first row at 230.
-        documento.Graphics.DrawString("Entradas desde " & fechaI & " hasta " & fechaF & "      Total: " & totalVentas - 1, _
+        documento.Graphics.DrawString("Entradas desde " & fechaI & " hasta " & fechaF & "      Total: " & totalVentas, _
                                         New Font("Lucida Bright", 12, FontStyle.Bold), _
                                         Brushes.Black, _
                                         30, 170)
@@ -148,7 +148,7 @@ Public Class frmEntradasPeriodo
                                             y)
 
             documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & _
-                                          "    Presentacion: " & dgvProductos.Item(6, i).Value & _
+                                          "    Presentacion: " & dgvProductos.Item(7, i).Value & _
                                           "   Ubicacion: " & dgvProductos.Item(9, i).Value, _
                                             New Font("Lucida Bright", 9, FontStyle.Regular), _
                                             Brushes.Black, _

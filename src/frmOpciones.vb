@@ -328,12 +328,12 @@ Public Class frmOpciones
             If MsgBox("Realmente desea eliminar la Empresa?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, Me.Text) = MsgBoxResult.Yes Then
                 If Conexion.eliminarEmpresa(dgvEmpresas.Item(0, dgvEmpresas.CurrentRow.Index).Value) Then
                     MsgBox("Empresa eliminada correctamente", MsgBoxStyle.Information, Me.Text)
-                    Conexion.insertarhistorial("Elimino el Articulo " & "(" & dgvEmpresas.Item(1, dgvEmpresas.CurrentRow.Index).Value & ")")
+                    Conexion.insertarhistorial("Elimino la Empresa " & "(" & dgvEmpresas.Item(1, dgvEmpresas.CurrentRow.Index).Value & ")")
                     Button5.PerformClick()
                     cargarForm()
                     frmPrincipal.estadisticas()
                 Else
-                    MsgBox("No se pudo eliminar el Articulo", MsgBoxStyle.Exclamation, Me.Text)
+                    MsgBox("No se pudo eliminar la Empresa", MsgBoxStyle.Exclamation, Me.Text)
                 End If
             End If
 

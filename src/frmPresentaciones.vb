@@ -238,7 +238,7 @@ Public Class frmPresentaciones
     End Sub
 
     'Boton Imprimir
-    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
+    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click, ntsImprimir.Click
         ' The report shows the rows already loaded and filtered into its grid by this form.
         informePresentaciones.MdiParent = frmPrincipal
         Me.Close()

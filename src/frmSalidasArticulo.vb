@@ -77,7 +77,7 @@ Public Class frmSalidasArticulo
         Informes.crearEncabezado(documento, pagina)
 
         ' The title sits at y 170, between the header and the first entry at 230.
-        documento.Graphics.DrawString("Salidas de " & nombreArticulo & "   Total: " & totalVentas - 1, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
+        documento.Graphics.DrawString("Salidas de " & nombreArticulo & "   Total: " & totalVentas, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
     End Sub
 
     Public Function escribir(ByRef e As Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
@@ -89,7 +89,7 @@ Public Class frmSalidasArticulo
         For i As Integer = valor To limite - 1
 
             documento.Graphics.DrawString("Articulo No. " & Me.dgvProductos.Item(0, i).Value & "    Cod. Barras: " & Me.dgvProductos.Item(1, i).Value & "   Nombre: " & Me.dgvProductos.Item(2, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString("Tipo: " & Me.dgvProductos.Item(3, i).Value & "    Presentacion: " & Me.dgvProductos.Item(6, i).Value & "   Ubicacion: " & Me.dgvProductos.Item(9, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25) 'Imprimo presentacion del producto
+            documento.Graphics.DrawString("Tipo: " & Me.dgvProductos.Item(3, i).Value & "    Presentacion: " & Me.dgvProductos.Item(7, i).Value & "   Ubicacion: " & Me.dgvProductos.Item(9, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25) 'Imprimo presentacion del producto
             documento.Graphics.DrawString("Fecha de Salida: " & Me.dgvProductos.Item(5, i).Value & "    Cantidad: " & Me.dgvProductos.Item(4, i).Value & "    Descripcion: " & Me.dgvProductos.Item(6, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 50) 'Imprimo descripcion del producto
             If conFoto = True Then
                 documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(Me.dgvProductos.Item(0, i).Value)), 720, y - 5, 78, 78)

@@ -81,7 +81,7 @@ Public Class frmSalidasPeriodo
         Dim txtFechaI As String = fechaInicio.Day & "/" & fechaInicio.Month & "/" & fechaInicio.Year
         Dim txtFechaF As String = fechaFinal.Day & "/" & fechaFinal.Month & "/" & fechaFinal.Year
 
-        documento.Graphics.DrawString("Salidas desde " & txtFechaI & " hasta " & txtFechaF & "      Total: " & totalVentas - 1, New Font("Lucida Bright", 12, FontStyle.Bold), Brushes.Black, 30, 170)
+        documento.Graphics.DrawString("Salidas desde " & txtFechaI & " hasta " & txtFechaF & "      Total: " & totalVentas, New Font("Lucida Bright", 12, FontStyle.Bold), Brushes.Black, 30, 170)
     End Sub
 
     ''' <summary>
@@ -93,7 +93,7 @@ Public Class frmSalidasPeriodo
         y = 230
         For i = valor To limite - 1
             documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & dgvProductos.Item(2, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    Presentacion: " & dgvProductos.Item(6, i).Value & "   Ubicacion: " & dgvProductos.Item(9, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25)
+            documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    Presentacion: " & dgvProductos.Item(7, i).Value & "   Ubicacion: " & dgvProductos.Item(9, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25)
             documento.Graphics.DrawString("Fecha de Salida: " & dgvProductos.Item(5, i).Value & "    Cantidad: " & dgvProductos.Item(4, i).Value & "    Descripcion: " & dgvProductos.Item(6, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 50)
             If conFoto Then
                 documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, i).Value)), 720, y - 5, 78, 78)

@@ -221,7 +221,7 @@ Public Class frmTipos
         End If
     End Sub
 
-    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
+    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click, ntsImprimir.Click
         ' The report grid was loaded and filtered together with this list, so it opens with the
         ' same rows.
         informeTipos.MdiParent = frmPrincipal

@@ -242,7 +242,7 @@ Public Class frmUbicaciones
 
     End Sub
 
-    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click
+    Private Sub btnImprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImprimir.Click, ntsImprimir.Click
 
         informeUbicaciones.MdiParent = frmPrincipal
         Me.Close()
