@@ -1,4 +1,0 @@
-Partial Public Class frmInformes
-    Inherits System.Windows.Forms.Form
-
-End Class
