@@ -56,7 +56,7 @@ Module Program
                 Loop
             End Using
         Catch ex As Exception
-            Console.Error.WriteLine(ex.ToString())
+            Console.Error.WriteLine(ex.Message)
         End Try
     End Sub
 
@@ -152,7 +152,6 @@ Module Program
                 If b.Length = 0 Then Return Nothing
                 If t = &H68 Then Return b(0) <> 0
                 If t = &H6D Then Return If(b.Length = 4, BitConverter.ToSingle(b, 0), BitConverter.ToDouble(b, 0))
-                If t = &H6F AndAlso b.Length = 4 Then Return New Date(1900, 1, 1).AddDays(BitConverter.ToUInt16(b, 0)).AddMinutes(BitConverter.ToUInt16(b, 2))
                 If t = &H6F Then Return New Date(1900, 1, 1).AddDays(BitConverter.ToInt32(b, 0)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(b, 4) / 0.3))
                 Return If(b.Length = 1, CLng(b(0)), If(b.Length = 2, BitConverter.ToInt16(b, 0), If(b.Length = 4, BitConverter.ToInt32(b, 0), BitConverter.ToInt64(b, 0))))
             Case &HA7, &HAF, &HE7, &HEF, &HA5, &HAD ' varchar, char, nvarchar, nchar, varbinary, binary
