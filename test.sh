@@ -3,9 +3,13 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
+dotnet build stubs/SqlServer/SqlServer.vbproj
 dotnet build tests/MinoDor.Tests.vbproj
+datos=$(mktemp -d)
 Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
 pids=$!
-trap 'kill $pids 2>/dev/null || true' EXIT
-sleep 2
+mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe 1433 "$datos" > "$datos/sqlserver.log" 2>&1 &
+pids="$pids $!"
+trap 'kill $pids 2>/dev/null || true; rm -rf "$datos"' EXIT
+for i in $(seq 60); do grep -q listening "$datos/sqlserver.log" && break; sleep 1; done
 DISPLAY=:99 dotnet test tests/MinoDor.Tests.vbproj --no-build
