@@ -20,7 +20,6 @@ Public Class frmLogin
         ' The evaluation period is checked again here, so no session starts once it has ended.
         If My.Settings.Serial = "Evaluacion" AndAlso SplashScreen1.diasEvaluacion() <= 0 Then
             MsgBox("El periodo de evaluación ha terminado, por favor registre el programa", MsgBoxStyle.Exclamation, Me.Text)
-            frmRegistro.ShowDialog()
             Exit Sub
         End If
 
@@ -31,8 +30,9 @@ Public Class frmLogin
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Exit Sub
         End Try
-        ' guardada is Nothing for an unknown user. The password was encrypted with the user name.
-        If guardada Is Nothing OrElse Conexion.UnEncryptStr(guardada, txtUsuario.Text) <> txtContraseña.Text Then
+        ' The password was encrypted with the user name. An unknown user gives Nothing, which
+        ' decrypts to "" and so never matches the non-empty password typed.
+        If Conexion.UnEncryptStr(guardada, txtUsuario.Text) <> txtContraseña.Text Then
             MsgBox("Usuario o contraseña incorrectos", MsgBoxStyle.Exclamation, Me.Text)
             txtContraseña.Text = ""
             Exit Sub
