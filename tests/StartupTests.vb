@@ -3,6 +3,16 @@ Imports MinoDor
 
 ' Inicio de sesión y periodo de evaluación, por los formularios como el programa los une.
 Public Class StartupTests
+    Implements IDisposable
+
+    ' Lo que cambian las pruebas vuelve a su valor para las demás.
+    Private ReadOnly fechaAntes As String = MinoDor.My.MySettings.Default.fechaFinal
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MinoDor.My.MySettings.Default.fechaFinal = fechaAntes
+        Permisos.editarPermisos = -1
+        Permisos.editarServidor = -1
+    End Sub
 
     ' Crea el usuario con frmNuevoUsuario; su botón Siguiente abre frmLogin.
     Private Function CrearUsuario(ByVal clave As String) As String
