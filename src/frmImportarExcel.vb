@@ -1,5 +1,5 @@
 Imports System.IO
-Imports System.Data.OleDb
+Imports ExcelOleDb
 Imports Microsoft.Office.Interop
 
 Public Class frmImportarExcel
