@@ -1592,6 +1592,30 @@ Public Class Conexion
             End Try
         End Using
     End Function
+    Public Shared Function restaurar_backup(ByVal RUTA As String) As Boolean
+        Dim sqlConBuilder As New SqlClient.SqlConnectionStringBuilder
+        sqlConBuilder.DataSource = My.Settings.Servidor
+        sqlConBuilder.InitialCatalog = "master"
+        sqlConBuilder.IntegratedSecurity = My.Settings.Integridad
+        sqlConBuilder.UserID = My.Settings.User
+        sqlConBuilder.Password = My.Settings.Password
+        SqlClient.SqlConnection.ClearAllPools()
+        Using consql As New SqlClient.SqlConnection(sqlConBuilder.ConnectionString)
+            Try
+                consql.Open()
+                Dim strsql As String = "RESTORE DATABASE [bdSIGORPROD] FROM DISK = @ruta WITH REPLACE"
+                Dim comando As New SqlClient.SqlCommand(strsql.ToString, consql)
+                comando.Parameters.AddWithValue("@ruta", RUTA & "")
+                comando.ExecuteNonQuery()
+                Return True
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Return False
+            Finally
+                consql.Close()
+            End Try
+        End Using
+    End Function
     Public Shared Function verificarBaseDatos(ByVal integridad, ByVal servidor, ByVal user, ByVal password)
         Dim cantidad As String = "0"
         Try
