@@ -64,6 +64,7 @@ Public Class frmHerramientas
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             frmImportarExcel.LibroExcel = OpenFileDialog1.FileName
             frmImportarExcel.ShowDialog()
+            frmImportarExcel.Dispose()
         End If
     End Sub
 
