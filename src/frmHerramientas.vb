@@ -64,6 +64,7 @@ Public Class frmHerramientas
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             frmImportarExcel.LibroExcel = OpenFileDialog1.FileName
             frmImportarExcel.ShowDialog()
+            If frmImportarExcel.lblInfoimport.Text = "Datos guardados" Then Conexion.insertarhistorial("Importo datos desde Excel (" & OpenFileDialog1.FileName & ")")
             frmImportarExcel.Dispose()
         End If
     End Sub
