@@ -72,6 +72,7 @@ Public Class HerramientasTests
         Dim resultado = ""
         Using frm As New frmHerramientas
             frm.Show()
+            frm.btnImportarExcel.PerformClick()
             Elegir(frm.OpenFileDialog1, archivo, Sub() frm.btnImportar.PerformClick(),
                    Sub()
                        Dim w = Application.OpenForms.OfType(Of frmImportarExcel).FirstOrDefault()
@@ -108,6 +109,7 @@ Public Class HerramientasTests
         Dim archivo = Ruta("copia") & ".bak"
         Using frm As New frmHerramientas
             frm.Show()
+            frm.btnExportarBackup.PerformClick()
             Assert.Contains("Copia de seguridad creada correctamente", Elegir(frm.SaveFileDialog2, archivo, Sub() frm.btnCrearBackup.PerformClick()))
         End Using
         Assert.True(IO.File.Exists(archivo))
@@ -121,6 +123,7 @@ Public Class HerramientasTests
         Assert.NotEqual(0, Id("Tipo", "T" & u))
         Using frm As New frmHerramientas
             frm.Show()
+            frm.btnImportarBackup.PerformClick()
             Assert.Contains("Copia de seguridad restaurada correctamente", Elegir(frm.OpenFileDialog2, archivo, Sub() frm.btnRestaurar.PerformClick()))
         End Using
         Assert.Equal(0, Id("Tipo", "T" & u))
