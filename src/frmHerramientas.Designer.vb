@@ -119,8 +119,8 @@ Partial Class frmHerramientas
         'SplitContainer2.Panel2
         '
         Me.SplitContainer2.Panel2.Controls.Add(Me.TabControl1)
-        Me.SplitContainer2.Size = New System.Drawing.Size(873, 433)
-        Me.SplitContainer2.SplitterDistance = 140
+        Me.SplitContainer2.Size = New System.Drawing.Size(903, 433)
+        Me.SplitContainer2.SplitterDistance = 170
         Me.SplitContainer2.TabIndex = 4
         Me.SplitContainer2.TabStop = False
         '
@@ -133,7 +133,7 @@ Partial Class frmHerramientas
         Me.ToolStrip2.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip2.Name = "ToolStrip2"
         Me.ToolStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
-        Me.ToolStrip2.Size = New System.Drawing.Size(140, 433)
+        Me.ToolStrip2.Size = New System.Drawing.Size(170, 433)
         Me.ToolStrip2.TabIndex = 1
         Me.ToolStrip2.Text = "ToolStrip2"
         '
@@ -147,7 +147,7 @@ Partial Class frmHerramientas
         Me.btnExportarExcel.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.btnExportarExcel.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btnExportarExcel.Name = "btnExportarExcel"
-        Me.btnExportarExcel.Size = New System.Drawing.Size(137, 36)
+        Me.btnExportarExcel.Size = New System.Drawing.Size(167, 36)
         Me.btnExportarExcel.Text = "    &Exportar a Excel"
         Me.btnExportarExcel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -161,7 +161,7 @@ Partial Class frmHerramientas
         Me.btnImportarExcel.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.btnImportarExcel.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btnImportarExcel.Name = "btnImportarExcel"
-        Me.btnImportarExcel.Size = New System.Drawing.Size(137, 36)
+        Me.btnImportarExcel.Size = New System.Drawing.Size(167, 36)
         Me.btnImportarExcel.Text = "    &Importar de Excel"
         Me.btnImportarExcel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -175,7 +175,7 @@ Partial Class frmHerramientas
         Me.btnExportarBackup.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.btnExportarBackup.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btnExportarBackup.Name = "btnExportarBackup"
-        Me.btnExportarBackup.Size = New System.Drawing.Size(137, 36)
+        Me.btnExportarBackup.Size = New System.Drawing.Size(167, 36)
         Me.btnExportarBackup.Text = "    &Crear Backup"
         Me.btnExportarBackup.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -189,7 +189,7 @@ Partial Class frmHerramientas
         Me.btnImportarBackup.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.btnImportarBackup.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btnImportarBackup.Name = "btnImportarBackup"
-        Me.btnImportarBackup.Size = New System.Drawing.Size(137, 36)
+        Me.btnImportarBackup.Size = New System.Drawing.Size(167, 36)
         Me.btnImportarBackup.Text = "    &Restaurar Backup"
         Me.btnImportarBackup.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -203,7 +203,7 @@ Partial Class frmHerramientas
         Me.btnHistorial.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.btnHistorial.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btnHistorial.Name = "btnHistorial"
-        Me.btnHistorial.Size = New System.Drawing.Size(137, 36)
+        Me.btnHistorial.Size = New System.Drawing.Size(167, 36)
         Me.btnHistorial.Text = "    &Historial"
         Me.btnHistorial.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -859,7 +859,7 @@ Partial Class frmHerramientas
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(873, 433)
+        Me.ClientSize = New System.Drawing.Size(903, 433)
         Me.Controls.Add(Me.SplitContainer2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
