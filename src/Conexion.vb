@@ -1784,6 +1784,15 @@ Public Class Conexion
 #End Region
 
 #Region "Existencia"
+    ' Mono's DataGridView makes no column for a Byte() field such as foto, while the reports read the
+    ' columns after it by their place in the query; an empty column is put back in its place.
+    Private Shared Sub enlazarInforme(ByVal dgvProductos As DataGridView, ByVal dt As DataTable)
+        dgvProductos.Columns.Clear()
+        dgvProductos.DataSource = dt
+        For Each columna As DataColumn In dt.Columns
+            If Not dgvProductos.Columns.Contains(columna.ColumnName) Then dgvProductos.Columns.Insert(columna.Ordinal, New DataGridViewImageColumn With {.Name = columna.ColumnName})
+        Next
+    End Sub
     Public Shared Sub listadoExistencias(ByRef dgvProductos As DataGridView, ByVal conCant As String)
         Try
             Dim cn As New SqlConnection
@@ -1801,7 +1810,7 @@ Public Class Conexion
 
             da = New SqlDataAdapter(cadenaSQL, cn)
             da.Fill(dt)
-            dgvProductos.DataSource = dt
+            enlazarInforme(dgvProductos, dt)
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1833,7 +1842,7 @@ Public Class Conexion
 
             da = New SqlDataAdapter(cadenaSQL, cn)
             da.Fill(dt)
-            dgvProductos.DataSource = dt
+            enlazarInforme(dgvProductos, dt)
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1850,7 +1859,7 @@ Public Class Conexion
             cadenaSQL = "select idProducto,codProducto,nombreProducto,tipo.nombreTipo,producto.cantidad,descripcion,presentacion.nombrePresentacion, foto, ubicacion.nombreUbicacion from producto inner join presentacion on producto.idPresentacion=presentacion.idPresentacion inner join tipo on producto.idTipo=tipo.idTipo inner join ubicacion on producto.idUbicacion=ubicacion.idubicacion where idEmpresa = " & Usuario.idEmpresa & " And producto.idPresentacion = " & idPresentacion
             da = New SqlDataAdapter(cadenaSQL, cn)
             da.Fill(dt)
-            dgvProductos.DataSource = dt
+            enlazarInforme(dgvProductos, dt)
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1867,7 +1876,7 @@ Public Class Conexion
             cadenaSQL = "select idProducto,codProducto,nombreProducto,tipo.nombreTipo,producto.cantidad,descripcion,presentacion.nombrePresentacion, foto, ubicacion.nombreUbicacion from producto inner join presentacion on producto.idPresentacion=presentacion.idPresentacion inner join tipo on producto.idTipo=tipo.idTipo inner join ubicacion on producto.idUbicacion=ubicacion.idubicacion where idEmpresa = " & Usuario.idEmpresa & " And producto.idUbicacion = " & idUbicacion
             da = New SqlDataAdapter(cadenaSQL, cn)
             da.Fill(dt)
-            dgvProductos.DataSource = dt
+            enlazarInforme(dgvProductos, dt)
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1886,7 +1895,7 @@ Public Class Conexion
             cadenaSQL = "select producto.idProducto,codProducto,nombreProducto,tipo.nombreTipo,venta.cantidad,venta.fechaVenta,descripcion,presentacion.nombrePresentacion, foto, ubicacion.nombreUbicacion from producto inner join presentacion on producto.idPresentacion=presentacion.idPresentacion inner join tipo on producto.idTipo=tipo.idTipo inner join ubicacion on producto.idUbicacion=ubicacion.idubicacion inner join venta on producto.idProducto = venta.idProducto where producto.idEmpresa = " & Usuario.idEmpresa & " And venta.fechaVenta >= '" & fechas & "' and venta.fechaVenta <= '" & fechas1 & "'"
             da = New SqlDataAdapter(cadenaSQL, cn)
             da.Fill(dt)
-            dgvProductos.DataSource = dt
+            enlazarInforme(dgvProductos, dt)
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1904,7 +1913,7 @@ Public Class Conexion
 
             da = New SqlDataAdapter(cadenaSQL, cn)
             da.Fill(dt)
-            dgvProductos.DataSource = dt
+            enlazarInforme(dgvProductos, dt)
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1924,7 +1933,7 @@ Public Class Conexion
 
             da = New SqlDataAdapter(cadenaSQL, cn)
             da.Fill(dt)
-            dgvProductos.DataSource = dt
+            enlazarInforme(dgvProductos, dt)
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -1943,7 +1952,7 @@ Public Class Conexion
 
             da = New SqlDataAdapter(cadenaSQL, cn)
             da.Fill(dt)
-            dgvProductos.DataSource = dt
+            enlazarInforme(dgvProductos, dt)
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -13,28 +13,6 @@ Public Class DatosTests
         Return CType(dgv.DataSource, DataTable)
     End Function
 
-    Private Shared Function Id(ByVal columna As String, ByVal tabla As String, ByVal nombre As String) As Integer
-        Return CInt(Conexion.ObtenerIDColumna("id" & columna, "nombre" & columna, tabla, nombre))
-    End Function
-
-    ' Empresa, tipo, presentación, ubicación y un artículo con 10 unidades; Usuario.idEmpresa queda en la empresa nueva.
-    Private Function NuevoArticulo() As Integer
-        Dim png As New IO.MemoryStream
-        Using bmp As New Bitmap(4, 4)
-            bmp.Save(png, Imaging.ImageFormat.Png)
-        End Using
-        Dim foto As New PictureBox With {.Image = Image.FromStream(New IO.MemoryStream(png.ToArray()))}
-        Assert.True(Conexion.insertarEmpresa("900" & sufijo, "Empresa " & sufijo, "604", "Calle 1", 5001, 5, "admin", "", "", "", "", "", "", foto, ""))
-        Usuario.idEmpresa = Id("Empresa", "empresa", "Empresa " & sufijo)
-        Assert.True(Conexion.insertarTipo("Tipo " & sufijo, "Si"))
-        Assert.True(Conexion.insertarPresentacion("Pres " & sufijo, "Si"))
-        Assert.True(Conexion.insertarUbicacion("Ubic " & sufijo))
-        Assert.True(Conexion.insertarProducto("77" & sufijo, "Art " & sufijo, Id("Tipo", "tipo", "Tipo " & sufijo), "10", "desc",
-                                              Id("Presentacion", "presentacion", "Pres " & sufijo), foto, "",
-                                              Id("Ubicacion", "ubicacion", "Ubic " & sufijo), Usuario.idEmpresa))
-        Return Id("Producto", "producto", "Art " & sufijo)
-    End Function
-
     ' Tipos: alta, nombre repetido rechazado con aviso, lista, filtro, renombrar y eliminar.
     <Fact>
     Public Sub TipoSeInsertaListaFiltraRenombraYElimina()
@@ -66,7 +44,7 @@ Public Class DatosTests
     Public Sub ArticuloSeListaConSusUniones()
         Dim avisos = Dialogos.Responder(
             Sub()
-                Dim idArticulo = NuevoArticulo()
+                Dim idArticulo = NuevoArticulo(sufijo)
                 Dim dgv As New DataGridView
                 Conexion.listaProductos(dgv)
                 Dim fila = Assert.Single(Tabla(dgv).Rows.Cast(Of DataRow))
@@ -84,7 +62,7 @@ Public Class DatosTests
     Public Sub EntradaYSalidaMuevenExistenciasYSeVenEnPeriodoYEstadisticas()
         Dim avisos = Dialogos.Responder(
             Sub()
-                Dim idArticulo = NuevoArticulo()
+                Dim idArticulo = NuevoArticulo(sufijo)
                 Dim dgv As New DataGridView
                 Assert.True(Conexion.insertarCompra(idArticulo, 5))
                 Assert.True(Conexion.insertarVenta(idArticulo, 3))

@@ -1,0 +1,70 @@
+Imports System.Data
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports MinoDor
+Imports Xunit
+
+' Los trabajos que fallaban por un desliz en los formularios existentes.
+Public Class ArreglosTests
+
+    Private ReadOnly sufijo As String = Guid.NewGuid().ToString("N").Substring(0, 10)
+
+    ' Entradas abre aunque Artículos haya dejado un filtro (0-3) que su lista de dos filtros no tiene.
+    <Fact>
+    Public Sub EntradasAbreConElFiltroQueDejaArticulos()
+        Usuario.filtro = 3
+        Dim frm = MinoDor.My.MyProject.Forms.frmEntradas
+        Assert.Empty(Dialogos.Responder(Sub() frm.cargarForm()))
+        Assert.Equal(0, frm.ComboBox1.SelectedIndex)
+        frm.Close()
+    End Sub
+
+    ' Páginas del informe de salidas por artículo, como las dibuja el propio formulario.
+    Private Function Paginas(ByVal documento As PrintDocument) As Bitmap
+        Dim vista As New PreviewPrintController
+        documento.PrintController = vista
+        documento.Print()
+        Return New Bitmap(vista.GetPreviewPageInfo()(0).Image)
+    End Function
+
+    Private Function Franja(ByVal pagina As Bitmap, ByVal desde As Integer, ByVal hasta As Integer) As String
+        Dim escala = pagina.Width / 850.0
+        Dim texto As New System.Text.StringBuilder
+        For y = CInt(desde * escala) To CInt(hasta * escala)
+            For x = 0 To pagina.Width - 1
+                texto.Append(pagina.GetPixel(x, y).ToArgb()).Append(","c)
+            Next
+        Next
+        Return texto.ToString()
+    End Function
+
+    ' El informe de salidas por artículo, abierto como lo abre frmInformes.
+    Private Function Informe(ByVal idArticulo As Integer) As Bitmap
+        Dim frm As New frmSalidasArticulo
+        Conexion.salidasArticulo(frm.dgvProductos, idArticulo)
+        frmSalidasArticulo.nombreArticulo = "Art " & sufijo
+        frm.Show()
+        Informe = Paginas(frm.PrintDocument1)
+        frm.Close()
+    End Function
+
+    ' Informe de salidas por artículo: la presentación sale de su columna y el total suma las cantidades.
+    <Fact>
+    Public Sub InformeDeSalidasImprimePresentacionYTotal()
+        Dim antes, despues As Bitmap
+        Dialogos.Responder(Sub()
+                               Dim idArticulo = NuevoArticulo(sufijo)
+                               Conexion.insertarVenta(idArticulo, 2)
+                               Conexion.insertarVenta(idArticulo, 3)
+                               antes = Informe(idArticulo)
+                               Conexion.modificarPresentacion(Id("Presentacion", "presentacion", "Pres " & sufijo), "Otra " & sufijo)
+                               despues = Informe(idArticulo)
+                           End Sub)
+        Assert.NotEqual(Franja(antes, 250, 275), Franja(despues, 250, 275))
+
+        Dim titulo As New PrintDocument
+        AddHandler titulo.PrintPage, Sub(s, e) e.Graphics.DrawString("Salidas de Art " & sufijo & "   Total: 5", New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
+        Assert.Equal(Franja(Paginas(titulo), 165, 200), Franja(antes, 165, 200))
+    End Sub
+
+End Class
