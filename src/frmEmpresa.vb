@@ -19,12 +19,13 @@ Public Class frmEmpresa
 
     Public Sub cargarform()
         Conexion.listaDepartamentos(cbDepartamento)
+        Conexion.listaCiudad(cbCiudad, cbDepartamento.SelectedValue)
         If idEmpresa = 0 Then
             btnAceptar.Visible = Permisos.crearEmpresa = True
         Else
             btnAceptar.Visible = Permisos.modificarEmpresa = True
             Dim ciudad As String = ""
-            ' Selecting the department loads its cities, so the city is chosen afterwards.
+            ' Selecting the department loads its cities, so the city (an id as text) comes after.
             Conexion.CargarInfoEmpresa(idEmpresa, txtNitRut, txtNombreEmpresa, txtDireccion, txtTelefono, txtOtroTelefono, txtFax, txtCelular, ciudad, cbDepartamento, txtPaginaWeb, txtEmail, txtSlogan)
             cbCiudad.SelectedValue = CInt(ciudad)
             Try
@@ -40,7 +41,7 @@ Public Class frmEmpresa
         cargarform()
     End Sub
 
-    Private Sub cbDepartamento_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbDepartamento.SelectedValueChanged
+    Private Sub cbDepartamento_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbDepartamento.SelectedIndexChanged
         ' While listaDepartamentos binds the list, SelectedValue is still a DataRowView.
         Try
             Conexion.listaCiudad(cbCiudad, cbDepartamento.SelectedValue)
