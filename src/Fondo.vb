@@ -25,7 +25,9 @@ Public Class Fondo
         If rbDefecto.Checked Then My.Settings.fondo = "Defecto"
         If rbNinguno.Checked Then My.Settings.fondo = "Ninguno"
         If rbPersonalizado.Checked Then
-            Dim destino As String = My.Application.Info.DirectoryPath & "\Background\fondo.jpg"
+            ' The file cargarfondo looks for; rutaFondo gets it with this system's separators, since
+            ' cargarfondo loads rutaFondo itself.
+            Dim destino As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "Background", "fondo.jpg")
             If OpenFileDialog1.FileName <> "" Then
                 ' The current background may be this very file, kept open by Image.FromFile.
                 Dim anterior As Image = frmPrincipal.BackgroundImage

@@ -169,7 +169,7 @@ Partial Class frmEmpresa
         Me.txtTelefono.Font = New System.Drawing.Font("Lucida Bright", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtTelefono.Location = New System.Drawing.Point(196, 187)
         Me.txtTelefono.Name = "txtTelefono"
-        Me.txtTelefono.Size = New System.Drawing.Size(130, 23)
+        Me.txtTelefono.Size = New System.Drawing.Size(120, 23)
         Me.txtTelefono.TabIndex = 120
         '
         'Label6
@@ -205,7 +205,7 @@ Partial Class frmEmpresa
         Me.txtFax.Font = New System.Drawing.Font("Lucida Bright", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtFax.Location = New System.Drawing.Point(196, 216)
         Me.txtFax.Name = "txtFax"
-        Me.txtFax.Size = New System.Drawing.Size(130, 23)
+        Me.txtFax.Size = New System.Drawing.Size(120, 23)
         Me.txtFax.TabIndex = 124
         '
         'Label8
@@ -243,7 +243,7 @@ Partial Class frmEmpresa
         Me.cbDepartamento.FormattingEnabled = True
         Me.cbDepartamento.Location = New System.Drawing.Point(196, 245)
         Me.cbDepartamento.Name = "cbDepartamento"
-        Me.cbDepartamento.Size = New System.Drawing.Size(130, 23)
+        Me.cbDepartamento.Size = New System.Drawing.Size(120, 23)
         Me.cbDepartamento.TabIndex = 128
         '
         'Label10

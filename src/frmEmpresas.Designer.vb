@@ -21,6 +21,7 @@ Partial Class frmEmpresas
     Private Sub InitializeComponent()
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.dgvEmpresas = New System.Windows.Forms.DataGridView
+        Me.btnNuevo = New System.Windows.Forms.Button
         Me.btnAceptar = New System.Windows.Forms.Button
         Me.btnCancelar = New System.Windows.Forms.Button
         Me.PictureBox10 = New System.Windows.Forms.PictureBox
@@ -41,9 +42,13 @@ Partial Class frmEmpresas
         Me.dgvEmpresas.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.dgvEmpresas.BackgroundColor = System.Drawing.Color.White
         Me.dgvEmpresas.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle1.Font = New System.Drawing.Font("Lucida Bright", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.SystemColors.ControlText
         DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.ActiveCaption
         DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
         Me.dgvEmpresas.DefaultCellStyle = DataGridViewCellStyle1
         Me.dgvEmpresas.Location = New System.Drawing.Point(76, 74)
         Me.dgvEmpresas.MultiSelect = False
@@ -53,6 +58,16 @@ Partial Class frmEmpresas
         Me.dgvEmpresas.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgvEmpresas.Size = New System.Drawing.Size(636, 236)
         Me.dgvEmpresas.TabIndex = 209
+        '
+        'btnNuevo
+        '
+        Me.btnNuevo.Font = New System.Drawing.Font("Lucida Bright", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnNuevo.Location = New System.Drawing.Point(445, 322)
+        Me.btnNuevo.Name = "btnNuevo"
+        Me.btnNuevo.Size = New System.Drawing.Size(85, 26)
+        Me.btnNuevo.TabIndex = 208
+        Me.btnNuevo.Text = "&Nueva"
+        Me.btnNuevo.UseVisualStyleBackColor = True
         '
         'btnAceptar
         '
@@ -138,6 +153,7 @@ Partial Class frmEmpresas
         Me.ClientSize = New System.Drawing.Size(730, 359)
         Me.ControlBox = False
         Me.Controls.Add(Me.dgvEmpresas)
+        Me.Controls.Add(Me.btnNuevo)
         Me.Controls.Add(Me.btnAceptar)
         Me.Controls.Add(Me.btnCancelar)
         Me.Controls.Add(Me.PictureBox10)
@@ -157,6 +173,7 @@ Partial Class frmEmpresas
 
     End Sub
     Friend WithEvents dgvEmpresas As System.Windows.Forms.DataGridView
+    Friend WithEvents btnNuevo As System.Windows.Forms.Button
     Friend WithEvents btnAceptar As System.Windows.Forms.Button
     Friend WithEvents btnCancelar As System.Windows.Forms.Button
     Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox

@@ -7,21 +7,25 @@ Public Class frmEmpresas
 
     Public Sub cargarForm()
         Conexion.listarEmpresas(dgvEmpresas)
+        btnNuevo.Visible = Permisos.crearEmpresa = True
     End Sub
 
     Private Sub frmEmpresas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cargarForm()
-        If Conexion.verificarEmpresa() = 0 Then
-            ' idEmpresa 0 puts frmEmpresa in new-company mode; the list is reloaded once it closes.
-            frmEmpresa.idEmpresa = 0
-            Using nueva As New frmEmpresa
-                nueva.ShowDialog()
-            End Using
-            cargarForm()
-        End If
+        ' With no company yet, the first one has to be created before anything else.
+        If Conexion.verificarEmpresa() = 0 Then btnNuevo_Click(btnNuevo, e)
     End Sub
 
-    Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click, dgvEmpresas.DoubleClick
+    Private Sub btnNuevo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNuevo.Click
+        ' idEmpresa 0 puts frmEmpresa in new-company mode; the list is reloaded once it closes.
+        frmEmpresa.idEmpresa = 0
+        Using nueva As New frmEmpresa
+            nueva.ShowDialog()
+        End Using
+        cargarForm()
+    End Sub
+
+    Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         If dgvEmpresas.CurrentRow Is Nothing Then Exit Sub
         Usuario.idEmpresa = dgvEmpresas.Item(0, dgvEmpresas.CurrentRow.Index).Value
         Usuario.nombreEmpresa = dgvEmpresas.Item(1, dgvEmpresas.CurrentRow.Index).Value
