@@ -255,6 +255,7 @@ Public Class frmOpciones
     End Sub
 
     Private Sub dgvPerfiles_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvPerfiles.SelectionChanged
+        If dgvPerfiles.CurrentRow Is Nothing Then Exit Sub
         Conexion.listarPermisos(dgvPermisos, dgvPerfiles.Item(0, dgvPerfiles.CurrentRow.Index).Value)
         dgvPermisos.Columns(0).Visible = False
         dgvPermisos.Columns(1).ReadOnly = True
