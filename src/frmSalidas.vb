@@ -22,7 +22,7 @@ Public Class frmSalidas
 
         ' Changing the index runs filtrar. Usuario.filtro is shared with frmArticulos, whose
         ' combo has four items; this one has two.
-        ComboBox1.SelectedIndex = If(Usuario.filtro > 1, 0, Usuario.filtro)
+        ComboBox1.SelectedIndex = If(Usuario.filtro < ComboBox1.Items.Count, Usuario.filtro, 0)
 
     End Sub
 
