@@ -19,6 +19,50 @@ Public Class ArreglosTests
         frm.Close()
     End Sub
 
+    ' El "Imprimir" del menú contextual de la lista hace lo que el botón Imprimir.
+    <Fact>
+    Public Sub ImprimirDelMenuContextualAbreElInforme()
+        Dim formas = MinoDor.My.MyProject.Forms
+        Dialogos.Responder(Sub()
+                               NuevoArticulo(sufijo)
+                               formas.frmPrincipal.Show()
+                               formas.frmTipos.cargarForm()
+                               formas.frmTipos.ntsImprimir.PerformClick()
+                           End Sub)
+        Assert.True(formas.informeTipos.Visible)
+        formas.informeTipos.Close()
+    End Sub
+
+    ' Al eliminar un artículo o una empresa, el historial guarda su nombre y su clase.
+    <Fact>
+    Public Sub EliminarDejaEnElHistorialElNombre()
+        Dim formas = MinoDor.My.MyProject.Forms
+        Dim historial As New DataGridView
+        Dim ultimo = Function()
+                         Conexion.listaHistorial(historial, "select * from historial order by idHistorial desc")
+                         Return CStr(CType(historial.DataSource, DataTable).Rows(0)("descripcion"))
+                     End Function
+        Dialogos.Responder(Sub()
+                               NuevoArticulo(sufijo)
+                               formas.frmArticulos.cargarForm()
+                               formas.frmArticulos.ntsEliminar.PerformClick()
+                           End Sub, DialogResult.Yes)
+        Assert.Equal("Elimino el Articulo (Art " & sufijo & ")", ultimo())
+
+        Dim empresa = Usuario.idEmpresa
+        Usuario.idEmpresa = 0
+        Dialogos.Responder(Sub()
+                               formas.frmOpciones.Show()
+                               formas.frmOpciones.ToolStripButton1.PerformClick()
+                               Conexion.listarEmpresas(formas.frmOpciones.dgvEmpresas)
+                               Dim fila = formas.frmOpciones.dgvEmpresas.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = empresa)
+                               formas.frmOpciones.dgvEmpresas.CurrentCell = fila.Cells(1)
+                               formas.frmOpciones.btnEliminarEmpresa.PerformClick()
+                           End Sub, DialogResult.Yes)
+        Assert.Equal("Elimino la Empresa (Empresa " & sufijo & ")", ultimo())
+        formas.frmOpciones.Close()
+    End Sub
+
     ' Páginas del informe de salidas por artículo, como las dibuja el propio formulario.
     Private Function Paginas(ByVal documento As PrintDocument) As Bitmap
         Dim vista As New PreviewPrintController
