@@ -12,6 +12,11 @@ Public Class CatalogoTests
         End Get
     End Property
 
+    ' The list forms and frmOpciones are MDI children of frmPrincipal, as in the program.
+    Public Sub New()
+        Fm.frmPrincipal.Show()
+    End Sub
+
     Private Shared Function Unico(ByVal p As String) As String
         Return p & Guid.NewGuid().ToString("N").Substring(0, 10)
     End Function
@@ -49,13 +54,16 @@ Public Class CatalogoTests
         Dim n = Unico("P")
         frmInfoPresentacion.nuevo = True
         Assert.Equal({OK}, Guardar(Fm.frmInfoPresentacion, Fm.frmInfoPresentacion.txtNombre, Fm.frmInfoPresentacion.btnAceptar, n))
-        Dim id = Tabla(Sub(g) Conexion.FiltrarPresentaciones(n, g)).Rows(0)(0)
-        frmInfoPresentacion.nuevo = False : frmInfoPresentacion.idTipo = id : frmInfoPresentacion.nombreTipo = n
+        ' Back in the reloaded list, the user filters and opens the row's details.
+        Fm.frmPresentaciones.txtFiltro.Text = n
+        Fm.frmPresentaciones.btnDetalles.PerformClick()
+        Assert.Equal(n, Fm.frmInfoPresentacion.txtNombre.Text)
         Assert.Equal({OK}, Guardar(Fm.frmInfoPresentacion, Fm.frmInfoPresentacion.txtNombre, Fm.frmInfoPresentacion.btnAceptar, n & "b"))
-        ' frmPresentaciones reopened and filled the report's grid, which the report counts.
+        ' The list reopened and filled the report's grid, which the report counts.
         Dim informe = CType(Fm.informePresentaciones.dgvProductos.DataSource, DataTable)
-        Assert.Equal(1, informe.Select("No. = " & id & " And Nombre = '" & n & "b'").Length)
-        Fm.informePresentaciones.Show()
+        Assert.Single(informe.Select("Nombre = '" & n & "b'"))
+        ' Without a printer Mono reports it in a message box; the count is taken on load either way.
+        Dialogos.Responder(Sub() Fm.informePresentaciones.Show())
         Assert.Equal(informe.Rows.Count, informePresentaciones.limiteTotal)
         Fm.informePresentaciones.Close()
     End Sub
