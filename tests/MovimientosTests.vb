@@ -12,10 +12,12 @@ Public Class MovimientosTests
         End Get
     End Property
 
-    ' Each test works in a company of its own, so the lists hold only its rows.
+    ' Each test works in a company of its own, so the lists hold only its rows. The lists open
+    ' from the main window, as MDI children that can be clicked only while it is shown.
     Public Sub New()
         Usuario.idEmpresa = New Random().Next(100000, Integer.MaxValue)
         Usuario.filtro = 0
+        F.frmPrincipal.Show()
     End Sub
 
     ' A new article with stock 0 in the current company; returns its id and name.
@@ -33,8 +35,8 @@ Public Class MovimientosTests
     End Function
 
     ' Nuevo of the list, then quantity and Guardar in frmInfoEntrada; returns the message texts.
-    Private Shared Function Registrar(ByVal nuevo As Button, ByVal cantidad As String) As List(Of String)
-        nuevo.PerformClick()
+    Private Shared Function Registrar(ByVal lista As Func(Of Button), ByVal cantidad As String) As List(Of String)
+        lista().PerformClick()
         F.frmInfoEntrada.txtCantidad.Text = cantidad
         Return Dialogos.Responder(Sub() F.frmInfoEntrada.btnAceptar.PerformClick())
     End Function
@@ -42,10 +44,13 @@ Public Class MovimientosTests
     <Fact>
     Public Sub EntradaSumaALaExistenciaYVuelveAEntradas()
         Dim a = Articulo()
-        F.frmEntradas.Show()
-        Assert.Equal({OK}, Registrar(F.frmEntradas.btnNuevo, "10"))
+        F.frmPrincipal.btnEntradas.PerformClick()
+        Assert.Equal({OK}, Registrar(Function() F.frmEntradas.btnNuevo, "10"))
         Assert.Equal(10, CInt(Conexion.cantidadProductoActual(a.Key)))
         Assert.Equal(a.Value, Filas(F.frmEntradas.dgvArticulos).Single()("Articulo"))
+        Dim g As New DataGridView
+        Conexion.listaHistorial(g, "select * from historial where descripcion = 'Inserto una nueva entrada del articulo (" & a.Value & ")'")
+        Assert.Single(Filas(g))
         F.frmEntradas.Close()
     End Sub
 
@@ -53,8 +58,8 @@ Public Class MovimientosTests
     Public Sub SalidaRestaSeListaFiltraEImprime()
         Dim a = Articulo()
         Conexion.insertarCompra(a.Key, 10)
-        F.frmSalidas.Show()
-        Assert.Equal({OK}, Registrar(F.frmSalidas.btnNuevo, "3"))
+        F.frmPrincipal.btnSalidas.PerformClick()
+        Assert.Equal({OK}, Registrar(Function() F.frmSalidas.btnNuevo, "3"))
         Dim s = F.frmSalidas
         Assert.Equal(7, CInt(Conexion.cantidadProductoActual(a.Key)))
         Assert.Equal(a.Value, Filas(s.dgvArticulos).Single()("Articulo"))
@@ -66,7 +71,7 @@ Public Class MovimientosTests
         Assert.Empty(Filas(s.dgvArticulos))
         s.DateTimePicker1.Value = Today
         Assert.Single(Filas(s.dgvArticulos))
-        s.btnImprimir.PerformClick()
+        Dialogos.Responder(Sub() s.btnImprimir.PerformClick())
         Assert.True(F.informeSalidas.Visible)
         Assert.Equal(a.Value, Filas(F.informeSalidas.dgvProductos).Single()("Articulo"))
         F.informeSalidas.Close()
@@ -76,11 +81,12 @@ Public Class MovimientosTests
     Public Sub ElSelectorPoneElArticuloEnElComboDelInforme()
         Dim a = Articulo(), b = Articulo()
         Conexion.insertarVenta(b.Key, 2) : Conexion.insertarCompra(b.Key, 4)
-        F.frmInformes.Show()
-        For Each caso In {New With {.tab = 6, .boton = F.frmInformes.Button8, .combo = F.frmInformes.cbArticulosSalidas},
-                          New With {.tab = 8, .boton = F.frmInformes.Button10, .combo = F.frmInformes.cbArticulosEntradas}}
-            F.frmInformes.TabControl1.SelectedIndex = caso.tab
-            Assert.Equal(a.Value, caso.combo.Text)
+        F.frmPrincipal.btnInformes.PerformClick()
+        Dim i = F.frmInformes
+        For Each c In {New With {.tab = 6, .buscar = i.Button8, .combo = i.cbArticulosSalidas, .informe = i.btnSalidasArticulo, .grid = F.frmSalidasArticulo.dgvProductos},
+                       New With {.tab = 8, .buscar = i.Button10, .combo = i.cbArticulosEntradas, .informe = i.btnEntradasArticulos, .grid = F.frmEntradasArticulo.dgvProductos}}
+            i.TabControl1.SelectedIndex = c.tab
+            Assert.Equal(a.Value, c.combo.Text)
             Dim reloj As New Timer With {.Interval = 50}
             AddHandler reloj.Tick, Sub()
                                        If Not F.listadoArticulosInforme.Visible Then Exit Sub
@@ -89,14 +95,13 @@ Public Class MovimientosTests
                                        F.listadoArticulosInforme.btnAceptar.PerformClick()
                                    End Sub
             reloj.Start()
-            caso.boton.PerformClick()
-            Assert.Equal(b.Value, caso.combo.Text)
+            c.buscar.PerformClick()
+            Assert.Equal(b.Value, c.combo.Text)
+            Dialogos.Responder(Sub() c.informe.PerformClick())
+            Assert.Equal(b.Key, Filas(c.grid).Single()("idProducto"))
+            CType(c.grid.FindForm(), Form).Close()
         Next
-        F.frmInformes.btnSalidasArticulo.PerformClick()
-        Assert.Equal(b.Key, Filas(F.frmSalidasArticulo.dgvProductos).Single()("idProducto"))
-        F.frmInformes.btnEntradasArticulos.PerformClick()
-        Assert.Equal(b.Key, Filas(F.frmEntradasArticulo.dgvProductos).Single()("idProducto"))
-        F.frmInformes.Close()
+        i.Close()
     End Sub
 
     <Fact>
@@ -115,7 +120,12 @@ Public Class MovimientosTests
     <Fact>
     Public Sub FiltroDeArticulosFueraDeRangoAbreSalidasPorArticulo()
         Usuario.filtro = 3
-        F.frmSalidas.Show()
+        Dim fallo As Exception = Nothing
+        Dim h As Threading.ThreadExceptionEventHandler = Sub(o, e) fallo = e.Exception
+        AddHandler Application.ThreadException, h
+        F.frmPrincipal.btnSalidas.PerformClick()
+        RemoveHandler Application.ThreadException, h
+        Assert.Null(fallo)
         Assert.Equal("Articulo", F.frmSalidas.ComboBox1.Text)
         Assert.True(F.frmSalidas.txtFiltro.Visible)
         F.frmSalidas.Close()
@@ -127,7 +137,7 @@ Public Class MovimientosTests
         Conexion.insertarVenta(a.Key, 1)
         Permisos.crearSalida = 0 : Permisos.imprimirSalidas = 0
         Try
-            F.frmSalidas.Show()
+            F.frmPrincipal.btnSalidas.PerformClick()
             Assert.Single(Filas(F.frmSalidas.dgvArticulos))
             Assert.False(F.frmSalidas.btnNuevo.Visible Or F.frmSalidas.btnImprimir.Visible Or F.frmSalidas.ntsImprimir.Enabled)
             F.frmSalidas.Close()
