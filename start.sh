@@ -1,10 +1,11 @@
 #!/usr/bin/env bash
-# Starts MinoDor: builds it, starts the SQL Server stand-in (data in stubs/SqlServer/bin/.../data) and, without a display, Xvfb.
+# Starts MinoDor: builds it, starts the printer (impresora.sh), the SQL Server stand-in (data in stubs/SqlServer/bin/.../data) and, without a display, Xvfb.
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build stubs/SqlServer/SqlServer.vbproj
 dotnet build src/MinoDor.vbproj
+bash ./impresora.sh
 mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe &
 pids=$!
 if [ -z "${DISPLAY:-}" ]; then Xvfb :90 -screen 0 1280x1024x24 >/dev/null 2>&1 & pids="$pids $!"; export DISPLAY=:90; fi

@@ -1,10 +1,11 @@
 #!/usr/bin/env bash
-# Builds the program, the stand-ins and the tests, starts Xvfb and the SQL Server stand-in, runs the tests, stops what it started.
+# Builds the program, the stand-ins and the tests, starts Xvfb, the printer (CUPS with cups-pdf) and the SQL Server stand-in, runs the tests, stops what it started.
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build stubs/SqlServer/SqlServer.vbproj
 dotnet build tests/MinoDor.Tests.vbproj
+bash ./impresora.sh
 datos=$(mktemp -d)
 Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
 pids=$!
