@@ -13,4 +13,4 @@ mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe 1433 "$datos" > "$datos/sqlse
 pids="$pids $!"
 trap 'kill $pids 2>/dev/null || true; rm -rf "$datos"' EXIT
 for i in $(seq 60); do grep -q listening "$datos/sqlserver.log" && break; sleep 1; done
-DISPLAY=:99 dotnet test tests/MinoDor.Tests.vbproj --no-build
+DISPLAY=:99 XDG_DATA_HOME="$datos" dotnet test tests/MinoDor.Tests.vbproj --no-build

@@ -28,11 +28,6 @@ Public NotInheritable Class SplashScreen1
         If My.Settings.Serial = "Evaluacion" Then
             ' The evaluation period starts at the first start and is saved at once.
             If My.Settings.fechaFinal = "" Then
-                ' Mono saves a setting still at its default as an empty value (Serial would become
-                ' ""), so every value is assigned before this first Save.
-                For Each valor As System.Configuration.SettingsPropertyValue In My.Settings.PropertyValues
-                    valor.PropertyValue = valor.PropertyValue
-                Next
                 My.Settings.fechaFinal = Now.AddDays(30).ToString()
                 My.Settings.Save()
             End If
