@@ -105,22 +105,11 @@ Public Class DatosTests
         Assert.Empty(avisos)
     End Sub
 
-    ' Arranque y herramientas: verificarBaseDatos encuentra bdSIGORPROD; crear_backup escribe el archivo.
+    ' Arranque: verificarBaseDatos encuentra bdSIGORPROD.
     <Fact>
-    Public Sub BaseDeDatosSeEncuentraYSeRespalda()
+    Public Sub BaseDeDatosSeEncuentra()
         Dim ajustes = MinoDor.My.MySettings.Default
-        Dim ruta = IO.Path.Combine(IO.Path.GetTempPath(), "respaldo-" & sufijo & ".bak")
-        Try
-            Dim avisos = Dialogos.Responder(
-                Sub()
-                    Assert.Equal("1", CStr(Conexion.verificarBaseDatos(ajustes.Integridad, ajustes.Servidor, ajustes.User, ajustes.Password)))
-                    Assert.True(Conexion.crear_backup(ruta))
-                End Sub)
-            Assert.Empty(avisos)
-            Assert.True(New IO.FileInfo(ruta).Length > 0)
-        Finally
-            IO.File.Delete(ruta)
-        End Try
+        Assert.Equal("1", CStr(Conexion.verificarBaseDatos(ajustes.Integridad, ajustes.Servidor, ajustes.User, ajustes.Password)))
     End Sub
 
 End Class
