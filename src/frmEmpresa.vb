@@ -20,10 +20,9 @@ Public Class frmEmpresa
     Public Sub cargarform()
         Conexion.listaDepartamentos(cbDepartamento)
         Conexion.listaCiudad(cbCiudad, cbDepartamento.SelectedValue)
-        If idEmpresa = 0 Then
-            btnAceptar.Visible = Permisos.crearEmpresa = True
-        Else
-            btnAceptar.Visible = Permisos.modificarEmpresa = True
+        Dim permitido As Boolean = Permisos.crearEmpresa = True
+        If idEmpresa <> 0 Then
+            permitido = Permisos.modificarEmpresa = True
             Dim ciudad As String = ""
             ' Selecting the department loads its cities, so the city (an id as text) comes after.
             Conexion.CargarInfoEmpresa(idEmpresa, txtNitRut, txtNombreEmpresa, txtDireccion, txtTelefono, txtOtroTelefono, txtFax, txtCelular, ciudad, cbDepartamento, txtPaginaWeb, txtEmail, txtSlogan)
@@ -34,7 +33,8 @@ Public Class frmEmpresa
             Catch ex As Exception
             End Try
         End If
-        lblAceptar.Visible = btnAceptar.Visible
+        btnAceptar.Visible = permitido
+        lblAceptar.Visible = permitido
     End Sub
 
     Private Sub frmEmpresa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
