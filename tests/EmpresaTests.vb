@@ -72,8 +72,6 @@ Public Class EmpresaTests
 
     <Fact>
     Public Sub FondoPersonalizadoSeCopiaSeGuardaYSeAplica()
-        ' Mono's settings provider saves unchanged settings as empty strings; mark them all changed.
-        For Each p In MySettings.Default.Properties : MySettings.Default(p.Name) = MySettings.Default(p.Name) : Next
         Dim f = MyProject.Forms.Fondo
         f.Show()
         f.OpenFileDialog1.FileName = Logo(9)
