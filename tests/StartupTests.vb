@@ -84,6 +84,18 @@ Public Class StartupTests
         Assert.True(f.IsDisposed)
     End Sub
 
+    ' Ayuda, dentro del programa: estado de la evaluación y registro que pide los datos obligatorios.
+    <Fact>
+    Public Sub AyudaMuestraLaEvaluacionYPideLosDatosParaRegistrar()
+        Evaluacion(Now.AddDays(7).ToString())
+        Usuario.cantidad = 7
+        Dim f = MinoDor.My.MyProject.Forms.frmAyuda
+        f.Show()
+        Assert.Equal("Producto de Evaluación: Queda(n) 7 dia(s)", f.lblEstado.Text)
+        Assert.Equal({"Por favor complete los datos obligatorios"}, Dialogos.Responder(Sub() f.btnRegistrar.PerformClick()))
+        f.Close()
+    End Sub
+
     ' Vencida o ilegible: solo Registrar o Salir, el login se niega y la fecha no se reinicia.
     <Theory>
     <InlineData(False)>
