@@ -43,15 +43,11 @@ Public Class HerramientasTests
         Return archivo
     End Function
 
-    Private Shared Function Id(tabla As String, nombre As String) As Integer
-        Return CInt(Conexion.ObtenerIDColumna("id" & tabla, "nombre" & tabla, tabla, nombre))
-    End Function
-
     <Fact>
     Public Sub ExportarAExcelEscribeLasMismasFilasQueLaLista()
         Dim u = Unico()
         Conexion.insertarTipo("T" & u, "No") : Conexion.insertarPresentacion("P" & u, "No") : Conexion.insertarUbicacion("U" & u)
-        Conexion.insertarProducto("C" & u, "A" & u, Id("Tipo", "T" & u), 4, DBNull.Value, Id("Presentacion", "P" & u), New PictureBox With {.Image = MinoDor.My.Resources.sinImagen}, "", Id("Ubicacion", "U" & u), Usuario.idEmpresa)
+        Conexion.insertarProducto("C" & u, "A" & u, Id("Tipo", "Tipo", "T" & u), 4, DBNull.Value, Id("Presentacion", "Presentacion", "P" & u), New PictureBox With {.Image = MinoDor.My.Resources.sinImagen}, "", Id("Ubicacion", "Ubicacion", "U" & u), Usuario.idEmpresa)
         Dim archivo = Ruta("exp") & ".xlsx"
         Using frm As New frmHerramientas
             frm.Show()
@@ -83,8 +79,8 @@ Public Class HerramientasTests
                    End Sub)
         End Using
         Assert.Equal("Todas las filas fueron guardadas, pulse Finalizar para salir", resultado)
-        Assert.NotEqual(0, Id("Producto", "A" & u))
-        Assert.NotEqual(0, Id("Tipo", "T" & u))
+        Assert.NotEqual(0, Id("Producto", "Producto", "A" & u))
+        Assert.NotEqual(0, Id("Tipo", "Tipo", "T" & u))
     End Sub
 
     ' Hojas de una columna van a Tipos, Ubicaciones o Presentaciones; si no coinciden las columnas, Siguiente queda apagado.
@@ -101,7 +97,7 @@ Public Class HerramientasTests
             Assert.True(w.btnSig.Enabled)
             w.btnSig.PerformClick()
         End Using
-        Assert.NotEqual(0, Id("Presentacion", "X" & u))
+        Assert.NotEqual(0, Id("Presentacion", "Presentacion", "X" & u))
     End Sub
 
     <Fact>
@@ -120,13 +116,13 @@ Public Class HerramientasTests
         Dim u = Unico(), archivo = Ruta("copia") & ".bak"
         Assert.True(Conexion.crear_backup(archivo))
         Conexion.insertarTipo("T" & u, "No")
-        Assert.NotEqual(0, Id("Tipo", "T" & u))
+        Assert.NotEqual(0, Id("Tipo", "Tipo", "T" & u))
         Using frm As New frmHerramientas
             frm.Show()
             frm.btnImportarBackup.PerformClick()
             Assert.Contains("Copia de seguridad restaurada correctamente", Elegir(frm.OpenFileDialog2, archivo, Sub() frm.btnRestaurar.PerformClick()))
         End Using
-        Assert.Equal(0, Id("Tipo", "T" & u))
+        Assert.Equal(0, Id("Tipo", "Tipo", "T" & u))
     End Sub
 
     <Fact>
