@@ -8,7 +8,7 @@ dotnet build src/MinoDor.vbproj
 bash ./impresora.sh
 mono stubs/SqlServer/bin/Debug/net48/SqlServer.exe &
 pids=$!
-if [ -z "${DISPLAY:-}" ]; then Xvfb :90 -screen 0 1280x1024x24 >/dev/null 2>&1 & pids="$pids $!"; export DISPLAY=:90; fi
+if [ -z "${DISPLAY:-}" ]; then Xvfb :90 -screen 0 1600x1200x24 >/dev/null 2>&1 & pids="$pids $!"; export DISPLAY=:90; fi
 trap 'kill $pids 2>/dev/null || true' EXIT
 sleep 3
 cd src/bin/Debug/net48 && mono MinoDor.exe

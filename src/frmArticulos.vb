@@ -183,7 +183,7 @@ Public Class frmArticulos
             frmInfoArticulo.idProducto = dgvArticulos.Item(0, dgvArticulos.CurrentRow.Index).Value
 
             frmInfoArticulo.MdiParent = frmPrincipal
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close)) ' closed once the grid has finished its double-click
             frmInfoArticulo.Show()
         End If
     End Sub

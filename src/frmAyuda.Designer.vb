@@ -251,12 +251,10 @@ Partial Class frmAyuda
         '
         'lblEstado
         '
-        Me.lblEstado.AutoSize = True
         Me.lblEstado.Font = New System.Drawing.Font("Lucida Bright", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblEstado.MaximumSize = New System.Drawing.Size(170, 0)
         Me.lblEstado.Location = New System.Drawing.Point(560, 135)
         Me.lblEstado.Name = "lblEstado"
-        Me.lblEstado.Size = New System.Drawing.Size(160, 15)
+        Me.lblEstado.Size = New System.Drawing.Size(170, 60)
         Me.lblEstado.TabIndex = 111
         Me.lblEstado.Text = "Producto de Evaluación"
         '

@@ -36,6 +36,7 @@ Public Class frmHerramientas
             MsgBox(respuesta, MsgBoxStyle.Exclamation, Me.Text)
         Else
             dgvHistorial.Columns(0).Visible = False
+            dgvHistorial.Columns("descripcion").AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
         End If
     End Sub
 

@@ -155,6 +155,7 @@ Public Class frmImportarExcel
         lblFilasGuard.Text = "Resultado"
         lblFilasGuard.Visible = True
         Dim bGuardado As Boolean = False
+        Dim bError As Boolean = False
 
         Try
 
@@ -188,11 +189,9 @@ Public Class frmImportarExcel
                             UbicacionProducto = ObtenerIDColumna("idUbicacion", "nombreUbicacion", "Ubicacion", dgvDatos(6, A).Value)
                         End If
                         If insertarProducto(dgvDatos(0, A).Value, dgvDatos(1, A).Value, TipoProducto, dgvDatos(3, A).Value, dgvDatos(4, A).Value, PresentacionProducto, pbArticulo, Me.Text, UbicacionProducto, Usuario.idEmpresa) = True Then
-                            ' The flag is overwritten on every row, so after the loop it holds the
-                            ' result of the last row only.
                             bGuardado = True
                         Else
-                            bGuardado = False
+                            bError = True
                             txtResultados.ForeColor = Color.Red
                             ' A is zero-based and the header row is not counted, so A = 0 is
                             ' reported as "La fila 1", which is the second row of the sheet.
@@ -204,7 +203,7 @@ Public Class frmImportarExcel
                         If insertarPresentacion(dgvDatos(0, A).Value, "No") = True Then
                             bGuardado = True
                         Else
-                            bGuardado = False
+                            bError = True
                             txtResultados.Text = txtResultados.Text + "Error: La fila " & A + 1 & " No se pudo guardar" & vbCrLf
                         End If
                     Next
@@ -213,7 +212,7 @@ Public Class frmImportarExcel
                         If insertarTipo(dgvDatos(0, A).Value, "No") = True Then
                             bGuardado = True
                         Else
-                            bGuardado = False
+                            bError = True
                             txtResultados.Text = txtResultados.Text + "Error: La fila " & A + 1 & " No se pudo guardar" & vbCrLf
                         End If
                     Next
@@ -222,15 +221,15 @@ Public Class frmImportarExcel
                         If insertarUbicacion(dgvDatos(0, A).Value) = True Then
                             bGuardado = True
                         Else
-                            bGuardado = False
+                            bError = True
                             txtResultados.Text = txtResultados.Text + "Error: La fila " & A + 1 & " No se pudo guardar" & vbCrLf
                         End If
                     Next
             End Select
-            If bGuardado Then
+            If bGuardado And Not bError Then
                 txtResultados.Text = "Todas las filas fueron guardadas, pulse Finalizar para salir"
             End If
-            lblInfoimport.Text = "Datos guardados"
+            If bGuardado Then lblInfoimport.Text = "Datos guardados"
         Catch ex As Exception
         End Try
 

@@ -194,7 +194,7 @@ Public Class frmPresentaciones
             frmInfoPresentacion.idTipo = dgvArticulos.Item(0, dgvArticulos.CurrentRow().Index).Value
 
             frmInfoPresentacion.MdiParent = frmPrincipal
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close)) ' closed once the grid has finished its double-click
             frmInfoPresentacion.Show()
         End If
 

@@ -185,7 +185,7 @@ Public Class frmTipos
             frmInfoTipo.nombreTipo = Me.dgvArticulos.Item(1, Me.dgvArticulos.CurrentRow.Index).Value
             frmInfoTipo.idTipo = Me.dgvArticulos.Item(0, Me.dgvArticulos.CurrentRow.Index).Value
             frmInfoTipo.MdiParent = frmPrincipal
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close)) ' closed once the grid has finished its double-click
             frmInfoTipo.Show()
         End If
 

@@ -204,7 +204,7 @@ Public Class frmUbicaciones
             frmInfoUbicaciones.nombreTipo = dgvArticulos.Item(1, dgvArticulos.CurrentRow.Index).Value
             frmInfoUbicaciones.idTipo = dgvArticulos.Item(0, dgvArticulos.CurrentRow.Index).Value
             frmInfoUbicaciones.MdiParent = frmPrincipal
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close)) ' closed once the grid has finished its double-click
             frmInfoUbicaciones.Show()
 
         End If

@@ -19,9 +19,10 @@ Public Class ArreglosTests
         frm.Close()
     End Sub
 
-    ' El "Imprimir" del menú contextual de la lista hace lo que el botón Imprimir.
+    ' El "Imprimir" del menú contextual de la lista hace lo que el botón Imprimir; el Imprimir de la
+    ' vista previa manda luego las páginas a la impresora y no otra vez a la vista previa.
     <Fact>
-    Public Sub ImprimirDelMenuContextualAbreElInforme()
+    Public Sub ImprimirDelMenuContextualAbreElInformeQueVaALaImpresora()
         Dim formas = MinoDor.My.MyProject.Forms
         Dialogos.Responder(Sub()
                                NuevoArticulo(sufijo)
@@ -30,6 +31,10 @@ Public Class ArreglosTests
                                formas.frmTipos.ntsImprimir.PerformClick()
                            End Sub)
         Assert.True(formas.informeTipos.Visible)
+        Dim vistaPrevia As New List(Of Boolean)
+        AddHandler formas.informeTipos.PrintDocument1.PrintPage, Sub(s, e) vistaPrevia.Add(CType(s, PrintDocument).PrintController.IsPreview)
+        Assert.Empty(Dialogos.Aceptar(Sub() formas.informeTipos.Button1.PerformClick()))
+        Assert.Equal({False}, vistaPrevia)
         formas.informeTipos.Close()
     End Sub
 

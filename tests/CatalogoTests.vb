@@ -122,6 +122,22 @@ Public Class CatalogoTests
         Fm.frmOpciones.Close()
     End Sub
 
+    ' El doble clic en una fila abre su detalle y la lista se cierra cuando la rejilla ha terminado su evento.
+    <Fact>
+    Public Sub DobleClicEnLaListaAbreElDetalle()
+        Dim n = Unico("T")
+        Assert.True(Conexion.insertarTipo(n, "Si"))
+        Fm.frmTipos.Show()
+        Fm.frmTipos.cargarForm()
+        Dim g = Fm.frmTipos.dgvArticulos
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(1).Value) = n).Cells(1)
+        g.GetType().GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {EventArgs.Empty})
+        Application.DoEvents()
+        Assert.True(g.IsDisposed)
+        Assert.Equal(n, Fm.frmInfoTipo.txtNombre.Text)
+        Fm.frmInfoTipo.Close()
+    End Sub
+
     <Fact>
     Public Sub NombreVacioSeRechazaSinGuardar()
         Dim antes = Tabla(Sub(g) Conexion.listaTipos(g)).Rows.Count

@@ -23,4 +23,21 @@ Public Module Dialogos
         Return textos
     End Function
 
+    ' Pulsa el botón Aceptar de los diálogos de Mono (archivos, impresión) cuando aparecen, da cada paso extra y cierra los MessageBox.
+    Public Function Aceptar(ByVal accion As Action, Optional ByVal paso As Action = Nothing) As List(Of String)
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "DialogForm").ToList()
+                                       CType(f.AcceptButton, Button).PerformClick()
+                                   Next
+                                   If paso IsNot Nothing Then paso()
+                               End Sub
+        reloj.Start()
+        Try
+            Return Responder(accion)
+        Finally
+            reloj.Stop()
+        End Try
+    End Function
+
 End Module

@@ -16,19 +16,7 @@ Public Class HerramientasTests
     ' Pone la ruta en el dialogo de archivos, pulsa su boton Guardar/Abrir cuando aparece y da cada paso extra.
     Private Shared Function Elegir(dialogo As FileDialog, archivo As String, accion As Action, Optional paso As Action = Nothing) As List(Of String)
         dialogo.FileName = archivo
-        Dim reloj As New Timer With {.Interval = 100}
-        AddHandler reloj.Tick, Sub()
-                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "DialogForm").ToList()
-                                       CType(f.AcceptButton, Button).PerformClick()
-                                   Next
-                                   If paso IsNot Nothing Then paso()
-                               End Sub
-        reloj.Start()
-        Try
-            Return Dialogos.Responder(accion)
-        Finally
-            reloj.Stop()
-        End Try
+        Return Dialogos.Aceptar(accion, paso)
     End Function
 
     ' Un libro hecho a mano: encabezados en la fila 1 y una fila por arreglo.
@@ -61,11 +49,9 @@ Public Class HerramientasTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ImportarDesdeExcelPasaPorElAsistenteYGuardaLosArticulos()
-        Dim u = Unico()
-        Dim archivo = Libro({"Codigo", "Nombre", "Tipo", "Cantidad", "Descripcion", "Presentacion", "Ubicacion"}, {"C" & u, "A" & u, "T" & u, "7", "hecho a mano", "P" & u, "U" & u})
-        Dim resultado = ""
+    ' Importa el libro desde Herramientas con el asistente en la tabla dada; devuelve el estado y el resultado que muestra.
+    Private Shared Function Importar(archivo As String, tabla As Integer) As String()
+        Dim textos As String() = Nothing
         Using frm As New frmHerramientas
             frm.Show()
             frm.btnImportarExcel.PerformClick()
@@ -73,14 +59,42 @@ Public Class HerramientasTests
                    Sub()
                        Dim w = Application.OpenForms.OfType(Of frmImportarExcel).FirstOrDefault()
                        If w Is Nothing OrElse Not w.Visible Then Return
-                       w.Button1.PerformClick() : w.btnSig.PerformClick()
-                       resultado = w.txtResultados.Text
+                       w.Button1.PerformClick() : w.cbTabla.SelectedIndex = tabla : w.btnSig.PerformClick()
+                       textos = {w.lblInfoimport.Text, w.txtResultados.Text}
                        w.Button4.PerformClick()
                    End Sub)
         End Using
-        Assert.Equal("Todas las filas fueron guardadas, pulse Finalizar para salir", resultado)
+        Return textos
+    End Function
+
+    Private Shared Function UltimoHistorial() As String
+        Dim g As New DataGridView
+        Conexion.listaHistorial(g, "select * from historial order by idHistorial desc")
+        Return CStr(CType(g.DataSource, DataTable).Rows(0)("descripcion"))
+    End Function
+
+    <Fact>
+    Public Sub ImportarDesdeExcelPasaPorElAsistenteYGuardaLosArticulos()
+        Dim u = Unico()
+        Dim archivo = Libro({"Codigo", "Nombre", "Tipo", "Cantidad", "Descripcion", "Presentacion", "Ubicacion"}, {"C" & u, "A" & u, "T" & u, "7", "hecho a mano", "P" & u, "U" & u})
+        Assert.Equal({"Datos guardados", "Todas las filas fueron guardadas, pulse Finalizar para salir"}, Importar(archivo, 0))
         Assert.NotEqual(0, Id("Producto", "Producto", "A" & u))
         Assert.NotEqual(0, Id("Tipo", "Tipo", "T" & u))
+        Assert.Equal("Importo datos desde Excel (" & archivo & ")", UltimoHistorial())
+    End Sub
+
+    ' Las filas que ya existen quedan listadas como error; sin ninguna fila guardada no hay "Datos guardados" ni historial.
+    <Fact>
+    Public Sub ImportarFilasRepetidasConservaLosErroresYSoloAnotaLoGuardado()
+        Dim u = Unico()
+        Dim archivo = Libro({"Nombre"}, {"T" & u}, {"N" & u})
+        Conexion.insertarTipo("T" & u, "No")
+        Dim errorFila = Function(n As Integer) "Error: La fila " & n & " No se pudo guardar" & vbCrLf
+        Assert.Equal({"Datos guardados", errorFila(1)}, Importar(archivo, 1))
+        Assert.NotEqual(0, Id("Tipo", "Tipo", "N" & u))
+        Conexion.insertarhistorial("Antes " & u)
+        Assert.Equal({"Guardando Datos...", errorFila(1) & errorFila(2)}, Importar(archivo, 1))
+        Assert.Equal("Antes " & u, UltimoHistorial())
     End Sub
 
     ' Hojas de una columna van a Tipos, Ubicaciones o Presentaciones; si no coinciden las columnas, Siguiente queda apagado.
