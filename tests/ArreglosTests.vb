@@ -42,17 +42,12 @@ Public Class ArreglosTests
     <Fact>
     Public Sub EliminarDejaEnElHistorialElNombre()
         Dim formas = MinoDor.My.MyProject.Forms
-        Dim historial As New DataGridView
-        Dim ultimo = Function()
-                         Conexion.listaHistorial(historial, "select * from historial order by idHistorial desc")
-                         Return CStr(CType(historial.DataSource, DataTable).Rows(0)("descripcion"))
-                     End Function
         Dialogos.Responder(Sub()
                                NuevoArticulo(sufijo)
                                formas.frmArticulos.cargarForm()
                                formas.frmArticulos.ntsEliminar.PerformClick()
                            End Sub, DialogResult.Yes)
-        Assert.Equal("Elimino el Articulo (Art " & sufijo & ")", ultimo())
+        Assert.Equal("Elimino el Articulo (Art " & sufijo & ")", UltimoHistorial())
 
         Dim empresa = Usuario.idEmpresa
         Usuario.idEmpresa = 0
@@ -64,7 +59,7 @@ Public Class ArreglosTests
                                formas.frmOpciones.dgvEmpresas.CurrentCell = fila.Cells(1)
                                formas.frmOpciones.btnEliminarEmpresa.PerformClick()
                            End Sub, DialogResult.Yes)
-        Assert.Equal("Elimino la Empresa (Empresa " & sufijo & ")", ultimo())
+        Assert.Equal("Elimino la Empresa (Empresa " & sufijo & ")", UltimoHistorial())
         formas.frmOpciones.Close()
     End Sub
 

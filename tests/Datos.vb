@@ -1,3 +1,4 @@
+Imports System.Data
 Imports System.Drawing
 Imports MinoDor
 Imports Xunit
@@ -7,6 +8,13 @@ Public Module Datos
 
     Public Function Id(ByVal columna As String, ByVal tabla As String, ByVal nombre As String) As Integer
         Return CInt(Conexion.ObtenerIDColumna("id" & columna, "nombre" & columna, tabla, nombre))
+    End Function
+
+    ' La descripción de la última entrada del historial.
+    Public Function UltimoHistorial() As String
+        Dim historial As New DataGridView
+        Conexion.listaHistorial(historial, "select * from historial order by idHistorial desc")
+        Return CStr(CType(historial.DataSource, DataTable).Rows(0)("descripcion"))
     End Function
 
     ' Empresa con logo, tipo, presentación, ubicación y un artículo con 10 unidades; Usuario.idEmpresa queda en la empresa nueva.

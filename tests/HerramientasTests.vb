@@ -67,12 +67,6 @@ Public Class HerramientasTests
         Return textos
     End Function
 
-    Private Shared Function UltimoHistorial() As String
-        Dim g As New DataGridView
-        Conexion.listaHistorial(g, "select * from historial order by idHistorial desc")
-        Return CStr(CType(g.DataSource, DataTable).Rows(0)("descripcion"))
-    End Function
-
     <Fact>
     Public Sub ImportarDesdeExcelPasaPorElAsistenteYGuardaLosArticulos()
         Dim u = Unico()
