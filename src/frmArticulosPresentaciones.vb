@@ -241,7 +241,7 @@ Public Class frmArticulosPresentaciones
                     y = 185
                     dato = 0
                     paginasF = 1
-                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+                    PrintDocument1.PrintController = New ControladorImpresion
                     PrintDocument1.Print()
                 Next
 

@@ -338,7 +338,7 @@ Public Class frmEntradasPeriodo
                     paginasF = 1
 
                     ' Imprimir
-                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+                    PrintDocument1.PrintController = New ControladorImpresion
                     PrintDocument1.Print()
                 Next
             End If

@@ -242,7 +242,7 @@ Public Class frmInformeListadoArticulos
                     y = 185
                     dato = 0
                     paginasF = 1
-                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+                    PrintDocument1.PrintController = New ControladorImpresion
                     PrintDocument1.Print()
                 Next
             End If

@@ -216,7 +216,7 @@ Public Class frmListadoExistencias
                     y = 185
                     dato = 0
                     paginasF = 1
-                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+                    PrintDocument1.PrintController = New ControladorImpresion
                     PrintDocument1.Print()
                 Next
             End If

@@ -198,7 +198,7 @@ Public Class informeTipos
                 For i As Integer = 1 To PrintDialog1.PrinterSettings.Copies
                     pagina = 0 : y = 185
                     dato = 0 : paginasF = 1
-                    PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
+                    PrintDocument1.PrintController = New ControladorImpresion
                     PrintDocument1.Print()
                 Next
             End If

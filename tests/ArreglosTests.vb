@@ -20,7 +20,7 @@ Public Class ArreglosTests
     End Sub
 
     ' El "Imprimir" del menú contextual de la lista hace lo que el botón Imprimir; el Imprimir de la
-    ' vista previa manda luego las páginas a la impresora y no otra vez a la vista previa.
+    ' vista previa manda luego las páginas a la impresora, a la escala del papel, y no otra vez a la vista previa.
     <Fact>
     Public Sub ImprimirDelMenuContextualAbreElInformeQueVaALaImpresora()
         Dim formas = MinoDor.My.MyProject.Forms
@@ -32,9 +32,23 @@ Public Class ArreglosTests
                            End Sub)
         Assert.True(formas.informeTipos.Visible)
         Dim vistaPrevia As New List(Of Boolean)
-        AddHandler formas.informeTipos.PrintDocument1.PrintPage, Sub(s, e) vistaPrevia.Add(CType(s, PrintDocument).PrintController.IsPreview)
+        Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "informeTipos" & sufijo & ".ps")
+        Dim ancho As Integer
+        AddHandler formas.informeTipos.PrintDocument1.BeginPrint, Sub(s, e)
+                                                                    Dim ajustes = CType(s, PrintDocument).PrinterSettings
+                                                                    ajustes.PrintToFile = True : ajustes.PrintFileName = archivo
+                                                                End Sub
+        AddHandler formas.informeTipos.PrintDocument1.PrintPage, Sub(s, e)
+                                                                   vistaPrevia.Add(CType(s, PrintDocument).PrintController.IsPreview)
+                                                                   ancho = e.PageSettings.PaperSize.Width
+                                                               End Sub
         Assert.Empty(Dialogos.Aceptar(Sub() formas.informeTipos.Button1.PerformClick()))
-        Assert.Equal({False}, vistaPrevia)
+        Assert.NotEmpty(vistaPrevia)
+        Assert.DoesNotContain(True, vistaPrevia)
+        ' En la página impresa (en puntos) las líneas del encabezado, que llegan a x 800 (centésimas de
+        ' pulgada), acaban en 576 puntos, antes del borde del papel: lo que llega al borde se ha cortado.
+        Dim caja = IO.File.ReadLines(archivo).First(Function(l) l.StartsWith("%%BoundingBox:")).Split(" "c)
+        Assert.InRange(CInt(caja(3)), 800 * 72 \ 100, ancho * 72 \ 100 - 1)
         formas.informeTipos.Close()
     End Sub
 
