@@ -6,13 +6,14 @@ Public Class Usuario
     Public Shared nombreEmpresa As String
 
     ''' <summary>
-    ''' Both functions share ms, so when extraction fails the exception is discarded and the last
-    ''' stream, possibly an article image or Nothing, is returned.
+    ''' Both functions share ms; when extraction fails the exception is discarded and
+    ''' Nothing is returned.
     ''' </summary>
     Public Shared Function ObtenerImagen() As IO.MemoryStream
         Try
             ms = New IO.MemoryStream(Conexion.ExtraerImagenEmpresa(idEmpresa))
         Catch ex As Exception
+            ms = Nothing
 
         End Try
         Return ms
@@ -22,6 +23,7 @@ Public Class Usuario
         Try
             ms = New IO.MemoryStream(Conexion.ExtraerImagenArticulo(idArticulo))
         Catch ex As Exception
+            ms = Nothing
 
         End Try
         Return ms
