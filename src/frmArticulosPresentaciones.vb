@@ -86,19 +86,24 @@ Public Class frmArticulosPresentaciones
     Dim y As Integer
     Function escribir(ByRef e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
 
-        Dim estado As Boolean = True
+        Dim estado As Boolean = limite < limiteTotal
         y = 230
 
         ' Each item takes 100 units of height: three text lines at +0, +25 and +50, a separator
         ' line at +80, and an optional 78x78 photo at the right.
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i As Integer = valor To limite - 1
-            documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & dgvProductos.Item(2, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    Presentacion: " & dgvProductos.Item(6, i).Value & "   Ubicacion: " & dgvProductos.Item(8, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25)
-            documento.Graphics.DrawString("Cantidad: " & dgvProductos.Item(4, i).Value & "    Descripcion: " & dgvProductos.Item(5, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 50)
+            documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & dgvProductos.Item(2, i).Value, fuente, Brushes.Black, 30, y)
+            documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    Presentacion: " & dgvProductos.Item(6, i).Value & "   Ubicacion: " & dgvProductos.Item(8, i).Value, fuente, Brushes.Black, 30, y + 25)
+            documento.Graphics.DrawString("Cantidad: " & dgvProductos.Item(4, i).Value & "    Descripcion: " & dgvProductos.Item(5, i).Value, fuente, Brushes.Black, 30, y + 50)
 
             'Foto
             If conFoto Then
-                documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(CInt(dgvProductos.Item(0, i).Value))), 720, y - 5, 78, 78)
+                Using flujo As System.IO.Stream = Usuario.ObtenerImagenArticulo(CInt(dgvProductos.Item(0, i).Value))
+                    Using imagen As Image = Image.FromStream(flujo)
+                        documento.Graphics.DrawImage(imagen, 720, y - 5, 78, 78)
+                    End Using
+                End Using
             End If
 
             documento.Graphics.DrawLine(Pens.Black, 30, y + 80, 800, y + 80)
@@ -108,6 +113,7 @@ Public Class frmArticulosPresentaciones
                 estado = False
             End If
         Next
+        End Using
 
         ' Together with dato += 1 in PrintPage, the next page starts at row limite. For example,
         ' with Informes.filasInformes = 5, page 1 draws rows 0 to 4, dato becomes 4 and then 5,
@@ -233,10 +239,11 @@ Public Class frmArticulosPresentaciones
 
             If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
                 ' The fields are reset before each pass because the print counters live in them.
                 ' Without the reset, a second copy would start after the last row.
-                For n As Integer = 1 To PrintDialog1.PrinterSettings.Copies
+                For n As Integer = 1 To copias
                     pagina = 0
                     y = 185
                     dato = 0
