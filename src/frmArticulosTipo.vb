@@ -78,32 +78,39 @@ Public Class frmArticulosTipo
 
         'Dibuja un enacbezado variable
         crearEncabezado(documento, pagina)
-        documento.Graphics.DrawString("Articulos de tipo: " & tipo & "      Total filas: " & (dgvProductos.Rows.Count - 1), _
-                                      New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold)
+            documento.Graphics.DrawString("Articulos de tipo: " & tipo & "      Total filas: " & (dgvProductos.Rows.Count - 1), _
+                                          fuenteTitulo, Brushes.Black, 30, 170)
+        End Using
 
     End Sub
 
     'Funcion para escribir los productos
     Public Function escribir(ByRef e As PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim ban As Boolean = True
+        Dim ban As Boolean = limite < limiteTotal
         y = 230
 
         'Escribir los articulos
+        Dim fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i = valor To limite - 1
             ' These indices fix the grid layout: 0 number, 1 barcode, 2 name, 3 type, 4 quantity,
             ' 5 description, 6 presentation, 8 location.
             documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    " & "Cod. Barras: " _
                                                  & dgvProductos.Item(1, i).Value & "   Nombre: " & dgvProductos.Item(2, i).Value, _
-                                                 New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
+                                                 fuente, Brushes.Black, 30, y)
             documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    " & "Presentacion: " _
                                                  & dgvProductos.Item(6, i).Value & "   Ubicacion: " & dgvProductos.Item(8, i).Value, _
-                                                  New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25)
+                                                  fuente, Brushes.Black, 30, y + 25)
             documento.Graphics.DrawString("Cantidad: " & dgvProductos.Item(4, i).Value & "    " & "Descripcion: " _
                                                  & dgvProductos.Item(5, i).Value, _
-                                                 New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 50)
+                                                 fuente, Brushes.Black, 30, y + 50)
             ' dibujamos la foto
             If conFoto = True Then
-                documento.Graphics.DrawImage(Image.FromStream(ObtenerImagenArticulo(dgvProductos.Item(0, i).Value)), 720, y - 5, 78, 78)
+                Using flujo As IO.Stream = ObtenerImagenArticulo(dgvProductos.Item(0, i).Value)
+                    Using imagen As Image = Image.FromStream(flujo)
+                        documento.Graphics.DrawImage(imagen, 720, y - 5, 78, 78)
+                    End Using
+                End Using
                 documento.Graphics.DrawLine(Pens.Black, 30, y + 80, 800, y + 80)
             Else
                 'dibujamos la linea negra
@@ -117,6 +124,7 @@ Public Class frmArticulosTipo
             If i = limiteTotal - 1 Then ban = False
 
         Next
+        fuente.Dispose()
         ' Together with the increment in PrintPage, this leaves dato at limite, so the next page
         ' starts on the first row not yet drawn. Changing either step alone repeats or skips a
         ' row.
@@ -252,8 +260,9 @@ Public Class frmArticulosTipo
             PrintDialog1.Document = PrintDocument1
             If PrintDialog1.ShowDialog() = DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
-                For n = 1 To PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
+                For n = 1 To copias
                     ' PrintPage keeps its position in fields that the preview render has already
                     ' advanced, so they are reset before every Print call or the output would
                     ' start past the last row.
