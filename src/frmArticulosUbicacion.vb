@@ -21,7 +21,7 @@ Public Class frmArticulosUbicacion
     limiteTotal = Me.dgvProductos.Rows.Count - 1
     y = 185
     pagina = 0
-    Me.lblValor.Text = Me.TrackBar1.Value & "%"
+    Me.lblValor.Text = Me.TrackBar1.Value * 10 & "%"
     Me.PrintPreviewControl1.StartPage = 0
     Me.PrintPreviewControl1.Zoom = 0.45
     Me.btnPagAnt.Enabled = False
@@ -70,15 +70,18 @@ Public Class frmArticulosUbicacion
   ''' has been drawn, which ends the document.
   ''' </summary>
   Function escribir(ByRef e As Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-    Dim condicion As Boolean = True
+    Dim condicion As Boolean = limiteTotal > 0
     y = 230
+    Dim fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
 
     For i As Integer = valor To limite - 1
-      documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & (dgvProductos.Item(2, i).Value), New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-      documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    Presentacion: " & dgvProductos.Item(6, i).Value & "   Ubicacion: " & dgvProductos.Item(8, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25)
-      documento.Graphics.DrawString("Cantidad: " & dgvProductos.Item(4, i).Value & "    Descripcion: " & dgvProductos.Item(5, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 50)
+      documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & (dgvProductos.Item(2, i).Value), fuente, Brushes.Black, 30, y)
+      documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    Presentacion: " & dgvProductos.Item(6, i).Value & "   Ubicacion: " & dgvProductos.Item(8, i).Value, fuente, Brushes.Black, 30, y + 25)
+      documento.Graphics.DrawString("Cantidad: " & dgvProductos.Item(4, i).Value & "    Descripcion: " & dgvProductos.Item(5, i).Value, fuente, Brushes.Black, 30, y + 50)
       If conFoto = True Then
-        documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, i).Value)), 720, y - 5, 78, 78)
+        Using flujo As System.IO.Stream = Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, i).Value), imagen As Image = Image.FromStream(flujo)
+          documento.Graphics.DrawImage(imagen, 720, y - 5, 78, 78)
+        End Using
       End If
       documento.Graphics.DrawLine(Pens.Black, 30, y + 80, 800, y + 80)
       ' Each entry is 100 units tall. Text lines sit at y, y + 25 and y + 50, the rule at y + 80,
@@ -89,6 +92,7 @@ Public Class frmArticulosUbicacion
       End If
 
     Next
+    fuente.Dispose()
     dato = limite - 1
     paginasF += 1
     Return condicion
