@@ -11,10 +11,11 @@ Public Class frmInfoArticulo
 
     Public Sub ObtenerImagen()
         Try
-            ' On any failure, imagen keeps whatever it held before.
+            ' On any failure, imagen is left empty.
             Dim ms As New IO.MemoryStream(Conexion.ExtraerImagenProducto(frmInfoArticulo.idProducto))
             frmInfoArticulo.imagen = ms
         Catch ex As Exception
+            frmInfoArticulo.imagen = Nothing
         End Try
     End Sub
     Public Sub cargarImagen()
@@ -22,7 +23,9 @@ Public Class frmInfoArticulo
             If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 'Cargamos la imagen
 
-                pbImagenArticulo.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                Dim anterior As System.Drawing.Image = pbImagenArticulo.Image
+                pbImagenArticulo.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+                If anterior IsNot Nothing Then anterior.Dispose()
 
             End If
         Catch ex As Exception
@@ -39,11 +42,11 @@ Public Class frmInfoArticulo
         If frmInfoArticulo.nuevo = True Then 'en caso de que el producto sea nuevo se pasa a la siguiente instruccion
         Else
             Try
+                Conexion.CargarInfoProducto(frmInfoArticulo.idProducto, txtCodBarras, txtNombre, cbTipo, txtCantidad, txtDescripcion, cbPresentacion, cbUbicacion)
                 ObtenerImagen()
                 ' Image.FromStream needs its stream to stay open for as long as the image is
                 ' shown, so the stream is kept in the shared imagen field.
                 pbImagenArticulo.Image = Image.FromStream(frmInfoArticulo.imagen)
-                Conexion.CargarInfoProducto(frmInfoArticulo.idProducto, txtCodBarras, txtNombre, cbTipo, txtCantidad, txtDescripcion, cbPresentacion, cbUbicacion)
             Catch ex As Exception
 
             End Try
@@ -77,6 +80,7 @@ Public Class frmInfoArticulo
     End Sub
     Private correct As Boolean
     Private idUbicacion, idPresentacion, idTipo As Integer
+    Private codBarras, nombre, cantidad, descripcion, titulo As String
 
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         Try
@@ -85,6 +89,11 @@ Public Class frmInfoArticulo
             idUbicacion = cbUbicacion.SelectedValue
             idTipo = cbTipo.SelectedValue
             idPresentacion = cbPresentacion.SelectedValue
+            codBarras = txtCodBarras.Text
+            nombre = txtNombre.Text
+            cantidad = txtCantidad.Text
+            descripcion = txtDescripcion.Text
+            titulo = Text
             pbCargando.Visible = True
             lblGuardando.Visible = True
             ' RunWorkerAsync throws while a save is still running, and the Catch turns a second
@@ -97,18 +106,19 @@ Public Class frmInfoArticulo
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        correct = False
         If nuevo = True Then
-            If Conexion.insertarProducto(txtCodBarras.Text, txtNombre.Text, idTipo, txtCantidad.Text, txtDescripcion.Text, idPresentacion, pbImagenArticulo, Text, idUbicacion, Usuario.idEmpresa) Then
+            If Conexion.insertarProducto(codBarras, nombre, idTipo, cantidad, descripcion, idPresentacion, pbImagenArticulo, titulo, idUbicacion, Usuario.idEmpresa) Then
                 ' The history entry is written only after the save returns True.
-                Conexion.insertarhistorial("Inserto un nuevo producto (" & txtNombre.Text & ")") 'se inserta el resgistro en la BD
                 correct = True
+                Conexion.insertarhistorial("Inserto un nuevo producto (" & nombre & ")") 'se inserta el resgistro en la BD
             Else
                 correct = False
             End If
         Else
-            If Conexion.modificarProducto(idProducto, txtCodBarras.Text, txtNombre.Text, idTipo, txtCantidad.Text, txtDescripcion.Text, idPresentacion, pbImagenArticulo, Text, idUbicacion) Then
-                Conexion.insertarhistorial("modifico el producto (" & txtNombre.Text & ")") 'se inserta el resgistro en la BD
+            If Conexion.modificarProducto(idProducto, codBarras, nombre, idTipo, cantidad, descripcion, idPresentacion, pbImagenArticulo, titulo, idUbicacion) Then
                 correct = True
+                Conexion.insertarhistorial("modifico el producto (" & nombre & ")") 'se inserta el resgistro en la BD
             Else
                 correct = False
             End If
