@@ -50,7 +50,8 @@ Public Class frmInformeListadoArticulos
         If dato + filas < limiteTotal Then
             e.HasMorePages = escribir(e, dato, dato + Informes.filas) ' Invocamos al método que se encargará de escribir las instrucciones a imprimir
         Else
-            e.HasMorePages = escribir(e, dato, dato + (limiteTotal - dato)) 'Invocamos al método que se encargará de escribir las instrucciones a imprimir
+            escribir(e, dato, dato + (limiteTotal - dato)) 'Invocamos al método que se encargará de escribir las instrucciones a imprimir
+            e.HasMorePages = False
         End If
 
         dato += 1
@@ -60,17 +61,19 @@ Public Class frmInformeListadoArticulos
         ' Header and column titles are drawn on every page above the rows, which start at y = 230.
         crearEncabezado(documento, pagina)
 
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold), fuenteColumna As New Font("Lucida Bright", 10, FontStyle.Bold)
         With documento.Graphics()
             'Titulo en Mayusculas
-            .DrawString("Listado de Articulos - " & dgvProductos.Rows.Count - 1, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170) 'titulo del grafico
-            .DrawString("No.", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 30, 200) 'titulo del grafico
-            .DrawString("Cod. Barras", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 70, 200) 'titulo del grafico
-            .DrawString("Nombre", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 175, 200) 'titulo del grafico
-            .DrawString("Presentacion", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 390, 200) 'titulo del grafico
-            .DrawString("Tipo", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 530, 200) 'titulo del grafico
-            .DrawString("Ubicacion", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 630, 200) 'titulo del grafico
-            .DrawString("Cantidad", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 730, 200) 'titulo del grafico
+            .DrawString("Listado de Articulos - " & dgvProductos.Rows.Count - 1, fuenteTitulo, Brushes.Black, 30, 170) 'titulo del grafico
+            .DrawString("No.", fuenteColumna, Brushes.Black, 30, 200) 'titulo del grafico
+            .DrawString("Cod. Barras", fuenteColumna, Brushes.Black, 70, 200) 'titulo del grafico
+            .DrawString("Nombre", fuenteColumna, Brushes.Black, 175, 200) 'titulo del grafico
+            .DrawString("Presentacion", fuenteColumna, Brushes.Black, 390, 200) 'titulo del grafico
+            .DrawString("Tipo", fuenteColumna, Brushes.Black, 530, 200) 'titulo del grafico
+            .DrawString("Ubicacion", fuenteColumna, Brushes.Black, 630, 200) 'titulo del grafico
+            .DrawString("Cantidad", fuenteColumna, Brushes.Black, 730, 200) 'titulo del grafico
         End With
+        End Using
 
     End Sub
 
@@ -85,15 +88,16 @@ Public Class frmInformeListadoArticulos
 
         y = 230
 
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         With documento.Graphics()
             For i = valor To limite - 1
-                .DrawString(dgvProductos.Item(0, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-                .DrawString(dgvProductos.Item(1, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 70, y)
-                .DrawString(dgvProductos.Item(2, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 175, y)
-                .DrawString(dgvProductos.Item(3, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 390, y)
-                .DrawString(dgvProductos.Item(4, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 530, y)
-                .DrawString(dgvProductos.Item(5, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 630, y)
-                .DrawString(dgvProductos.Item(6, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 730, y)
+                .DrawString(dgvProductos.Item(0, i).Value, fuente, Brushes.Black, 30, y)
+                .DrawString(dgvProductos.Item(1, i).Value, fuente, Brushes.Black, 70, y)
+                .DrawString(dgvProductos.Item(2, i).Value, fuente, Brushes.Black, 175, y)
+                .DrawString(dgvProductos.Item(3, i).Value, fuente, Brushes.Black, 390, y)
+                .DrawString(dgvProductos.Item(4, i).Value, fuente, Brushes.Black, 530, y)
+                .DrawString(dgvProductos.Item(5, i).Value, fuente, Brushes.Black, 630, y)
+                .DrawString(dgvProductos.Item(6, i).Value, fuente, Brushes.Black, 730, y)
                 .DrawLine(Pens.Black, 30, y + 20, 800, y + 20)
                 If i = limiteTotal - 1 Then
                     VComprobantes = False
@@ -102,6 +106,7 @@ Public Class frmInformeListadoArticulos
                 y += 30
             Next i
         End With
+        End Using
 
         ' Setting dato to limite - 1 works with the dato += 1 in PrintPage, so the next page
         ' starts at limite. With filas at 20, the first page draws rows 0 to 19, dato becomes 19
@@ -233,11 +238,12 @@ Public Class frmInformeListadoArticulos
 
             If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Short = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
 
                 Dim i As Integer
 
-                For i = 1 To PrintDialog1.PrinterSettings.Copies
+                For i = 1 To copias
                     pagina = 0
                     y = 185
                     dato = 0
