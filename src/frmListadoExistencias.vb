@@ -75,19 +75,22 @@ Public Class frmListadoExistencias
     ''' returns False once the last data row is drawn, and it also advances dato and paginasF.
     ''' </summary>
     Public Function escribir(ByRef e As PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim a As Boolean = True
+        Dim a As Boolean = limite < limiteTotal
         y = 230
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For index As Integer = valor To limite - 1
             documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, index).Value & "    Cod. Barras: " & dgvProductos.Item(1, index).Value & "   Nombre: " & dgvProductos.Item(2, index).Value, _
-                               New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
+                               fuente, Brushes.Black, 30, y)
             documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, index).Value & "    Presentacion: " & dgvProductos.Item(6, index).Value & "   Ubicacion: " & dgvProductos.Item(8, index).Value, _
-                                  New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25)
+                                  fuente, Brushes.Black, 30, y + 25)
             documento.Graphics.DrawString("Cantidad: " & dgvProductos.Item(4, index).Value & "    Descripcion: " & dgvProductos.Item(5, index).Value, _
-                                  New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 50)
+                                  fuente, Brushes.Black, 30, y + 50)
             If conFoto Then
                 ' The photo is looked up by the item code in column 0 and drawn 78 x 78 at the
                 ' right edge of the block.
-                documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, index).Value)), 720, y - 5, 78, 78)
+                Using flujo As IO.Stream = Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, index).Value), imagen As Image = Image.FromStream(flujo)
+                    documento.Graphics.DrawImage(imagen, 720, y - 5, 78, 78)
+                End Using
             End If
 
             documento.Graphics.DrawLine(Pens.Black, 30, (y + 80), 800, (y + 80))
@@ -97,6 +100,7 @@ Public Class frmListadoExistencias
                 a = False
             End If
         Next
+        End Using
         ' The caller adds 1 after this, so the next page starts at row limite.
         dato = limite - 1
         paginasF = paginasF + 1
@@ -207,11 +211,12 @@ Public Class frmListadoExistencias
             PrintDialog1.Document = PrintDocument1
             If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
 
                 ' Each copy is sent as a separate print job, so the page counters are reset before
                 ' every job.
-                For i As Integer = 1 To PrintDialog1.PrinterSettings.Copies
+                For i As Integer = 1 To copias
                     pagina = 0
                     y = 185
                     dato = 0
