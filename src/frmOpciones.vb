@@ -58,6 +58,7 @@ Public Class frmOpciones
 
         registro = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Microsoft SQL Server", False)
         instancias = registro.GetValue("InstalledInstances")
+        registro.Close()
 
         Return instancias
     End Function
@@ -302,8 +303,9 @@ Public Class frmOpciones
         Else
 
 
+            ok = True
             For I = 0 To dgvPermisos.Rows.Count - 1
-                ok = Conexion.modificarPermiso(dgvPermisos.Item(0, I).Value, dgvPermisos.Item(2, I).Value)
+                If Not Conexion.modificarPermiso(dgvPermisos.Item(0, I).Value, dgvPermisos.Item(2, I).Value) Then ok = False
             Next
             If ok = True Then
                 MsgBox("Datos guardados correctamente", MsgBoxStyle.Information, "Permisos")
