@@ -230,6 +230,7 @@ Public Class frmPresentaciones
                 MsgBox("Registro eliminado correctamente", MsgBoxStyle.OkOnly Or MsgBoxStyle.Information, Text)
                 Conexion.insertarhistorial("Elimino la Presentacion (" & dgvArticulos.Item(1, dgvArticulos.CurrentRow().Index).Value & ")")
                 Me.cargarForm()
+                frmPrincipal.estadisticas()
             Else
                 MsgBox("No se pudo eliminar el registro", MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, Text)
             End If
