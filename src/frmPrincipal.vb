@@ -415,9 +415,13 @@ Public Class frmPrincipal
             ' itself is loaded from rutaFondo.
             d4 = My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\Background\fondo.jpg")
             If d4 = True Then
-                ' Image.FromFile keeps the file open until the image is disposed, so the file
-                ' cannot be replaced while it is the background.
-                Me.BackgroundImage = System.Drawing.Image.FromFile(My.Settings.rutaFondo)
+                ' The loaded image is copied and closed, so the file is not kept open while it is
+                ' the background, and the previous background is released.
+                Dim anterior As System.Drawing.Image = Me.BackgroundImage
+                Using img As System.Drawing.Image = System.Drawing.Image.FromFile(My.Settings.rutaFondo)
+                    Me.BackgroundImage = New System.Drawing.Bitmap(img)
+                End Using
+                If anterior IsNot Nothing Then anterior.Dispose()
             Else
                 ' Falling back to Defecto and saving means the next start no longer looks for the
                 ' custom file.
