@@ -215,6 +215,7 @@ Public Class frmTipos
                 MsgBox("Registro eliminado correctamente", MsgBoxStyle.Information, Me.Text)
                 Conexion.insertarhistorial("Elimino el tipo de Articulo (" & Me.dgvArticulos.Item(1, Me.dgvArticulos.CurrentRow.Index).Value & ")")
                 cargarForm()
+                frmPrincipal.estadisticas()
             Else
                 MsgBox("No se pudo eliminar el registro", MsgBoxStyle.Exclamation, Me.Text)
             End If
