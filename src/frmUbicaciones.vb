@@ -235,6 +235,7 @@ Public Class frmUbicaciones
                 MsgBox("Registro eliminado correctamente", 64, Me.Text)
                 Conexion.insertarhistorial("Elimino la Ubicacion (" & dgvArticulos.Item(1, dgvArticulos.CurrentRow.Index).Value & ")")
                 cargarForm()
+                frmPrincipal.estadisticas()
             Else
                 MsgBox("No se pudo eliminar el registro", 48, Me.Text)
             End If
