@@ -78,14 +78,15 @@ Public Class informeEntradas
     ''' set that field before calling it.
     ''' </summary>
     Function escribir(ByRef e As Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim ent As Boolean = True
+        Dim ent As Boolean = limiteTotal > 0
         y = 230
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i As Integer = valor To limite - 1
-            documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 90, y)
-            documento.Graphics.DrawString(dgvProductos.Item(2, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 375, y)
+            documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, fuente, Brushes.Black, 30, y)
+            documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, fuente, Brushes.Black, 90, y)
+            documento.Graphics.DrawString(dgvProductos.Item(2, i).Value, fuente, Brushes.Black, 375, y)
 
-            documento.Graphics.DrawString(dgvProductos.Item(3, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 690, y)
+            documento.Graphics.DrawString(dgvProductos.Item(3, i).Value, fuente, Brushes.Black, 690, y)
 
             ' Rule drawn 20 units below each row's text.
             documento.Graphics.DrawLine(Pens.Black, 30, y + 20, 800, y + 20)
@@ -95,6 +96,7 @@ Public Class informeEntradas
             End If
             y += 30
         Next
+        End Using
         dato = limite - 1
         paginasF += 1
         Return ent
@@ -210,10 +212,11 @@ Public Class informeEntradas
             PrintDialog1.Document = PrintDocument1
             If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
                 ' Each copy is a separate Print call. The counters are reset every time because
                 ' PrintPage carries on from dato and pagina.
-                For i As Integer = 1 To PrintDialog1.PrinterSettings.Copies
+                For i As Integer = 1 To copias
                     pagina = 0
                     y = 185
                     dato = 0
