@@ -73,11 +73,13 @@ Public Class informeSalidas
         ' The header and column headings sit above y 230, so they do not overlap the rows already
         ' drawn.
         Informes.crearEncabezado(documento, pagina)
-        documento.Graphics.DrawString("Listado de Salidas - " & dgvProductos.Rows.Count - 1, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
-        documento.Graphics.DrawString("No.", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 30, 200)
-        documento.Graphics.DrawString("Articulo", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 90, 200)
-        documento.Graphics.DrawString("Fecha Salida", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 375, 200)
-        documento.Graphics.DrawString("Cantidad", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 650, 200)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold), fuenteColumna As New Font("Lucida Bright", 10, FontStyle.Bold)
+        documento.Graphics.DrawString("Listado de Salidas - " & dgvProductos.Rows.Count - 1, fuenteTitulo, Brushes.Black, 30, 170)
+        documento.Graphics.DrawString("No.", fuenteColumna, Brushes.Black, 30, 200)
+        documento.Graphics.DrawString("Articulo", fuenteColumna, Brushes.Black, 90, 200)
+        documento.Graphics.DrawString("Fecha Salida", fuenteColumna, Brushes.Black, 375, 200)
+        documento.Graphics.DrawString("Cantidad", fuenteColumna, Brushes.Black, 650, 200)
+        End Using
     End Sub
 
     Dim y As Integer
@@ -85,16 +87,17 @@ Public Class informeSalidas
 
     'Escribe las filas de una pagina
     Function escribir(ByRef e As PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim hasMorePages As Boolean = True
+        Dim hasMorePages As Boolean = limite < limiteTotal
         ' Rows start below the column headings drawn at 200. They are 30 units apart, and each is
         ' underlined 20 units below its text.
         y = 230
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For j As Integer = valor To limite - 1
             'Escribrir en el documento  
-            documento.Graphics.DrawString(dgvProductos(0, j).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString(dgvProductos(1, j).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 90, y)
-            documento.Graphics.DrawString(dgvProductos(2, j).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 375, y)
-            documento.Graphics.DrawString(dgvProductos(3, j).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 690, y)
+            documento.Graphics.DrawString(dgvProductos(0, j).Value, fuente, Brushes.Black, 30, y)
+            documento.Graphics.DrawString(dgvProductos(1, j).Value, fuente, Brushes.Black, 90, y)
+            documento.Graphics.DrawString(dgvProductos(2, j).Value, fuente, Brushes.Black, 375, y)
+            documento.Graphics.DrawString(dgvProductos(3, j).Value, fuente, Brushes.Black, 690, y)
             documento.Graphics.DrawLine(Pens.Black, 30, y + 20, 800, y + 20)
             'Cuando es la ultima iteracion se cambia a falso, para terminar el proceso de paginar
             If j = limiteTotal - 1 Then hasMorePages = False
@@ -102,6 +105,7 @@ Public Class informeSalidas
             y = y + 30
 
         Next j
+        End Using
         ' This leaves dato one short of the next start row, and the caller's dato += 1 completes
         ' it, so these two steps must stay paired.
         dato = limite - 1
@@ -240,10 +244,11 @@ Public Class informeSalidas
             PrintDialog1.Document = PrintDocument1
             If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
                 Dim i As Integer
 
-                For i = 1 To PrintDialog1.PrinterSettings.Copies
+                For i = 1 To copias
 
                     ' Paging state lives in fields, so it is reset before every copy, or the next
                     ' pass would start past the last row.
