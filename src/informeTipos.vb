@@ -53,7 +53,8 @@ Public Class informeTipos
             e.HasMorePages = escribir(e, dato, dato + filas)
         Else
             ' The last page is clamped so drawing stops at limiteTotal.
-            e.HasMorePages = escribir(e, dato, dato + (limiteTotal - dato))
+            escribir(e, dato, dato + (limiteTotal - dato))
+            e.HasMorePages = False
         End If
         ' escribir leaves dato at limite - 1, and adding one starts the next page at limite. For
         ' example, rows 0 to 19 leave dato at 19, and the next page starts at 20.
@@ -192,10 +193,11 @@ Public Class informeTipos
             PrintDialog1.Document = PrintDocument1
             If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
                 ' Each copy is a separate Print call, and PrintPage depends on the form counters,
                 ' so they are reset before every pass.
-                For i As Integer = 1 To PrintDialog1.PrinterSettings.Copies
+                For i As Integer = 1 To copias
                     pagina = 0 : y = 185
                     dato = 0 : paginasF = 1
                     PrintDocument1.PrintController = New ControladorImpresion
