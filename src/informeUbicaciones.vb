@@ -74,11 +74,12 @@ Public Class informeUbicaciones
     ''' 200.
     ''' </summary>
     Public Function escribir(ByRef e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim continuar As Boolean = True
+        Dim continuar As Boolean = limite < limiteTotal
         y = 230
+        Dim fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i As Integer = valor To limite - 1
-            documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 400, y)
+            documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, fuente, Brushes.Black, 30, y)
+            documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, fuente, Brushes.Black, 400, y)
             documento.Graphics.DrawLine(Pens.Black, 30, y + 20, 800, y + 20)
 
             ' limiteTotal - 1 is the last data row; once it is drawn, no further page is
@@ -88,6 +89,7 @@ Public Class informeUbicaciones
             End If
             y = y + 30
         Next
+        fuente.Dispose()
         ' Together with the increment after the call in PrintPage, this makes the next page start
         ' at index limite, the row right after the last one drawn.
         dato = limite - 1
@@ -211,8 +213,9 @@ Public Class informeUbicaciones
 
             If PrintDialog1.ShowDialog = DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
-                For i As Integer = 1 To PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
+                For i As Integer = 1 To copias
                     pagina = 0
                     y = 185
                     dato = 0
