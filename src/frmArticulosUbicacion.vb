@@ -199,8 +199,9 @@ Public Class frmArticulosUbicacion
       PrintDialog1.Document = PrintDocument1
       If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
         PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-        PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
-        For i As Integer = 1 To PrintDialog1.PrinterSettings.Copies
+        Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+        PrintDocument1.PrinterSettings.Copies = 1
+        For i As Integer = 1 To copias
           ' PrintPage continues from these counters. Without this reset, each copy after the first
           ' would start past the last row.
           pagina = 0

@@ -223,11 +223,12 @@ Public Class frmEntradasArticulo
             PrintDialog1.Document = PrintDocument1
             If PrintDialog1.ShowDialog = DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
                 ' PrintPage changes pagina, y, dato and paginasF while it runs, so they are reset
                 ' before every Print call. Otherwise a later copy would start after the rows
                 ' already printed.
-                For i = 1 To PrintDialog1.PrinterSettings.Copies
+                For i = 1 To copias
                     pagina = 0
                     y = 185
                     dato = 0

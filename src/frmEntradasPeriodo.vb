@@ -328,9 +328,10 @@ Public Class frmEntradasPeriodo
             If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' Asigna impresora selecionada al printdocument1
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
                 ' Repetir impresion por el numero de copias
-                For i As Integer = 1 To PrintDialog1.PrinterSettings.Copies
+                For i As Integer = 1 To copias
                     ' Resetear
                     pagina = 0
                     y = 185

@@ -230,9 +230,10 @@ Public Class frmSalidasArticulo
             PrintDialog1.Document = PrintDocument1   'le mando la instancia del documento creado
             If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings   'configuracion de la impresora
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies  'numero de copias
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies  'numero de copias
+                PrintDocument1.PrinterSettings.Copies = 1
                 ' Each copy is a separate Print run of the whole document.
-                For qq = 1 To PrintDialog1.PrinterSettings.Copies  'ciclo repetitivo el numero de copias
+                For qq = 1 To copias  'ciclo repetitivo el numero de copias
                     pagina = 0
                     Me.y = 185
                     dato = 0

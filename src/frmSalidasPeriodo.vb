@@ -213,10 +213,11 @@ Public Class frmSalidasPeriodo
             PrintDialog1.Document = PrintDocument1
             If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
                 ' Each copy is a separate Print run, so the paging counters must be reset first.
                 ' Otherwise PrintPage would carry on from where the previous run stopped.
-                For i = 1 To PrintDialog1.PrinterSettings.Copies
+                For i = 1 To copias
                     pagina = 0
                     y = 185
                     dato = 0

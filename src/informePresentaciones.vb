@@ -178,8 +178,9 @@ Public Class informePresentaciones
 
             If PrintDialog1.ShowDialog = DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
-                PrintDocument1.PrinterSettings.Copies = PrintDialog1.PrinterSettings.Copies
-                For i As Integer = 1 To PrintDialog1.PrinterSettings.Copies
+                Dim copias As Integer = PrintDialog1.PrinterSettings.Copies
+                PrintDocument1.PrinterSettings.Copies = 1
+                For i As Integer = 1 To copias
                     pagina = 0
                     y = 185
                     dato = 0
