@@ -85,7 +85,7 @@ Public Class frmEntradasArticulo
     End Sub
 
     Public Function escribir(ByRef e As PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim se As Boolean = True
+        Dim se As Boolean = limite < limiteTotal
         y = 230
 
         For i = valor To limite - 1

@@ -128,7 +128,7 @@ Public Class frmEntradasPeriodo
                            ByVal valor As Integer, _
                            ByVal limite As Integer)
         ' Devuelve false cuando ya no hay paginas que imprimir
-        Dim retorna As Boolean = True
+        Dim retorna As Boolean = limite < limiteTotal
 
         ' Asiganar posicion inicial
         y = 230

@@ -81,7 +81,7 @@ Public Class frmSalidasArticulo
     End Sub
 
     Public Function escribir(ByRef e As Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim siguiente As Boolean = True
+        Dim siguiente As Boolean = limite < limiteTotal
         Me.y = 230
 
         ' Each entry takes 100 units: three text lines at 0, 25 and 50, the photo from -5 spanning

@@ -89,7 +89,7 @@ Public Class frmSalidasPeriodo
     ''' 730. Returns False once row limiteTotal - 1 has been drawn.
     ''' </summary>
     Public Function escribir(ByRef e As PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim retorno As Boolean = True
+        Dim retorno As Boolean = limite < limiteTotal
         y = 230
         For i = valor To limite - 1
             documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & dgvProductos.Item(2, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)

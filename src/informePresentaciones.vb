@@ -60,7 +60,7 @@ Public Class informePresentaciones
     End Sub
 
     Public Function escribir(ByRef e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim continuar As Boolean = True
+        Dim continuar As Boolean = limite < limiteTotal
         y = 230
         For i As Integer = valor To limite - 1
             documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
