@@ -79,7 +79,9 @@ Public Class frmArticulosPresentaciones
         Informes.crearEncabezado(documento, pagina)
 
         'Detalles del reporte
-        documento.Graphics.DrawString("Articulos por presentacion: " & presentacion & "      Total filas: " & dgvProductos.Rows.Count - 1, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold)
+        documento.Graphics.DrawString("Articulos por presentacion: " & presentacion & "      Total filas: " & dgvProductos.Rows.Count - 1, fuenteTitulo, Brushes.Black, 30, 170)
+        End Using
 
     End Sub
 

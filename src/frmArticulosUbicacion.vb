@@ -61,7 +61,9 @@ Public Class frmArticulosUbicacion
     ' The header and title are drawn after the rows. The title at y 170 sits above the first row
     ' at y 230.
     Informes.crearEncabezado(documento, pagina)
-    documento.Graphics.DrawString("Articulos por Ubicacion: " & Ubicacion & "      Total filas: " & (dgvProductos.Rows.Count - 1), New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
+    Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold)
+    documento.Graphics.DrawString("Articulos por Ubicacion: " & Ubicacion & "      Total filas: " & (dgvProductos.Rows.Count - 1), fuenteTitulo, Brushes.Black, 30, 170)
+    End Using
 
   End Sub
 

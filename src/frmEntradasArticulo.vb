@@ -79,29 +79,34 @@ Public Class frmEntradasArticulo
         ' The header and title are drawn after the rows; each row block starts at y 230, below the
         ' title at 170.
         Informes.crearEncabezado(documento, pagina)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold)
         documento.Graphics.DrawString("Entradas de " & nombreArticulo & "   Total: " & totalCompras, _
-                  New Font("Lucida Bright", 15, FontStyle.Bold), _
+                  fuenteTitulo, _
                   Brushes.Black, 30, 170)
+        End Using
     End Sub
 
     Public Function escribir(ByRef e As PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
         Dim se As Boolean = limite < limiteTotal
         y = 230
 
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i = valor To limite - 1
             documento.Graphics.DrawString("Articulo No. " & dgvProductos(0, i).Value & "    Cod. Barras: " & dgvProductos(1, i).Value & "   Nombre: " & dgvProductos(2, i).Value, _
-                  New Font("Lucida Bright", 9, FontStyle.Regular), _
+                  fuente, _
                   Brushes.Black, 30, y)
             documento.Graphics.DrawString("Tipo: " & dgvProductos(3, i).Value & "    Presentacion: " & dgvProductos(7, i).Value & "   Ubicacion: " & dgvProductos(9, i).Value, _
-                  New Font("Lucida Bright", 9, FontStyle.Regular), _
+                  fuente, _
                   Brushes.Black, 30, y + 25)
             documento.Graphics.DrawString("Fecha de Entrada: " & dgvProductos(5, i).Value & "    Cantidad: " & dgvProductos(4, i).Value & "    Descripcion: " & dgvProductos(6, i).Value, _
-                  New Font("Lucida Bright", 9, FontStyle.Regular), _
+                  fuente, _
                   Brushes.Black, 30, y + 50)
             ' With conFoto on, one image is requested per printed row, on every render of the
             ' preview and every printed copy.
             If conFoto Then
-                documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(dgvProductos(0, i).Value)), 720, y - 5, 78, 78)
+                Using flujo As IO.Stream = Usuario.ObtenerImagenArticulo(dgvProductos(0, i).Value), imagen As Image = Image.FromStream(flujo)
+                    documento.Graphics.DrawImage(imagen, 720, y - 5, 78, 78)
+                End Using
             End If
 
             documento.Graphics.DrawLine(Pens.Black, 30, y + 80, 800, y + 80)
@@ -111,6 +116,7 @@ Public Class frmEntradasArticulo
             ' Returning False here tells PrintPage that no more pages follow.
             If i = limiteTotal - 1 Then se = False
         Next
+        End Using
 
         dato = limite - 1
         paginasF += 1

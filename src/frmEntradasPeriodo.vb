@@ -115,10 +115,12 @@ Public Class frmEntradasPeriodo
         Dim fechaF As String = fechaFinal.Day & "/" & fechaFinal.Month & "/" & fechaFinal.Year
 
         ' This line is drawn at y 170, between the header and the first row at 230.
+        Using fuenteTitulo As New Font("Lucida Bright", 12, FontStyle.Bold)
         documento.Graphics.DrawString("Entradas desde " & fechaI & " hasta " & fechaF & "      Total: " & totalVentas, _
-                                        New Font("Lucida Bright", 12, FontStyle.Bold), _
+                                        fuenteTitulo, _
                                         Brushes.Black, _
                                         30, 170)
+        End Using
 
     End Sub
 
@@ -134,6 +136,7 @@ Public Class frmEntradasPeriodo
         y = 230
 
         ' Tomamos los datos desde el valor hasta el limite
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i As Integer = valor To limite - 1
 
             '--------------Dibujar Cuerpo---------------------
@@ -142,7 +145,7 @@ Public Class frmEntradasPeriodo
             documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & _
                                           "    Cod. Barras: " & dgvProductos.Item(1, i).Value & _
                                           "   Nombre: " & dgvProductos.Item(2, i).Value, _
-                                            New Font("Lucida Bright", 9, FontStyle.Regular), _
+                                            fuente, _
                                             Brushes.Black, _
                                             30, _
                                             y)
@@ -150,7 +153,7 @@ Public Class frmEntradasPeriodo
             documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & _
                                           "    Presentacion: " & dgvProductos.Item(7, i).Value & _
                                           "   Ubicacion: " & dgvProductos.Item(9, i).Value, _
-                                            New Font("Lucida Bright", 9, FontStyle.Regular), _
+                                            fuente, _
                                             Brushes.Black, _
                                             30, _
                                             y + 25)
@@ -158,7 +161,7 @@ Public Class frmEntradasPeriodo
             documento.Graphics.DrawString("Fecha de Entrada: " & dgvProductos.Item(5, i).Value & _
                                           "    Cantidad: " & dgvProductos.Item(4, i).Value & _
                                           "    Descripcion: " & dgvProductos.Item(6, i).Value, _
-                                            New Font("Lucida Bright", 9, FontStyle.Regular), _
+                                            fuente, _
                                             Brushes.Black, _
                                             30, _
                                             y + 50)
@@ -167,9 +170,11 @@ Public Class frmEntradasPeriodo
             If conFoto Then
                 ' The photo is 78 by 78 at x 720, starting 5 units above the row text. It is
                 ' looked up by the article number in column 0.
-                documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, i).Value)), _
+                Using flujo As IO.Stream = Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, i).Value), imagen As Image = Image.FromStream(flujo)
+                    documento.Graphics.DrawImage(imagen, _
                                             720, _
                                             y - 5, 78, 78)
+                End Using
             End If
 
             '--------------Dibujar Linea Divisora---------------------
@@ -184,6 +189,7 @@ Public Class frmEntradasPeriodo
                 retorna = False
             End If
         Next
+        End Using
         dato = limite - 1
         paginasF += 1
         Return retorna

@@ -59,7 +59,9 @@ Public Class frmListadoExistencias
         ' The header is drawn after the rows on the same page graphics.
         Informes.crearEncabezado(documento, pagina)
 
-        documento.Graphics.DrawString("Listado de Existencias" + " - " + CStr(dgvProductos.Rows.Count() - 1), New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold)
+        documento.Graphics.DrawString("Listado de Existencias" + " - " + CStr(dgvProductos.Rows.Count() - 1), fuenteTitulo, Brushes.Black, 30, 170)
+        End Using
 
     End Sub
 

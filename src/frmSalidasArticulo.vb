@@ -77,7 +77,9 @@ Public Class frmSalidasArticulo
         Informes.crearEncabezado(documento, pagina)
 
         ' The title sits at y 170, between the header and the first entry at 230.
-        documento.Graphics.DrawString("Salidas de " & nombreArticulo & "   Total: " & totalVentas, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold)
+        documento.Graphics.DrawString("Salidas de " & nombreArticulo & "   Total: " & totalVentas, fuenteTitulo, Brushes.Black, 30, 170)
+        End Using
     End Sub
 
     Public Function escribir(ByRef e As Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
@@ -86,13 +88,16 @@ Public Class frmSalidasArticulo
 
         ' Each entry takes 100 units: three text lines at 0, 25 and 50, the photo from -5 spanning
         ' 78, and a rule at 80.
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i As Integer = valor To limite - 1
 
-            documento.Graphics.DrawString("Articulo No. " & Me.dgvProductos.Item(0, i).Value & "    Cod. Barras: " & Me.dgvProductos.Item(1, i).Value & "   Nombre: " & Me.dgvProductos.Item(2, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString("Tipo: " & Me.dgvProductos.Item(3, i).Value & "    Presentacion: " & Me.dgvProductos.Item(7, i).Value & "   Ubicacion: " & Me.dgvProductos.Item(9, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25) 'Imprimo presentacion del producto
-            documento.Graphics.DrawString("Fecha de Salida: " & Me.dgvProductos.Item(5, i).Value & "    Cantidad: " & Me.dgvProductos.Item(4, i).Value & "    Descripcion: " & Me.dgvProductos.Item(6, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 50) 'Imprimo descripcion del producto
+            documento.Graphics.DrawString("Articulo No. " & Me.dgvProductos.Item(0, i).Value & "    Cod. Barras: " & Me.dgvProductos.Item(1, i).Value & "   Nombre: " & Me.dgvProductos.Item(2, i).Value, fuente, Brushes.Black, 30, y)
+            documento.Graphics.DrawString("Tipo: " & Me.dgvProductos.Item(3, i).Value & "    Presentacion: " & Me.dgvProductos.Item(7, i).Value & "   Ubicacion: " & Me.dgvProductos.Item(9, i).Value, fuente, Brushes.Black, 30, y + 25) 'Imprimo presentacion del producto
+            documento.Graphics.DrawString("Fecha de Salida: " & Me.dgvProductos.Item(5, i).Value & "    Cantidad: " & Me.dgvProductos.Item(4, i).Value & "    Descripcion: " & Me.dgvProductos.Item(6, i).Value, fuente, Brushes.Black, 30, y + 50) 'Imprimo descripcion del producto
             If conFoto = True Then
-                documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(Me.dgvProductos.Item(0, i).Value)), 720, y - 5, 78, 78)
+                Using flujo As IO.Stream = Usuario.ObtenerImagenArticulo(Me.dgvProductos.Item(0, i).Value), imagen As Image = Image.FromStream(flujo)
+                    documento.Graphics.DrawImage(imagen, 720, y - 5, 78, 78)
+                End Using
             End If
             documento.Graphics.DrawLine(Pens.Black, 30, y + 80, 800, y + 80)    'Imprimo una linea
 
@@ -104,6 +109,7 @@ Public Class frmSalidasArticulo
                 siguiente = False
             End If
         Next
+        End Using
 
         ' Together with the increment in PrintPage, this leaves dato on limite, the first row of
         ' the next page.

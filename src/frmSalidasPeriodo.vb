@@ -81,7 +81,9 @@ Public Class frmSalidasPeriodo
         Dim txtFechaI As String = fechaInicio.Day & "/" & fechaInicio.Month & "/" & fechaInicio.Year
         Dim txtFechaF As String = fechaFinal.Day & "/" & fechaFinal.Month & "/" & fechaFinal.Year
 
-        documento.Graphics.DrawString("Salidas desde " & txtFechaI & " hasta " & txtFechaF & "      Total: " & totalVentas, New Font("Lucida Bright", 12, FontStyle.Bold), Brushes.Black, 30, 170)
+        Using fuenteTitulo As New Font("Lucida Bright", 12, FontStyle.Bold)
+        documento.Graphics.DrawString("Salidas desde " & txtFechaI & " hasta " & txtFechaF & "      Total: " & totalVentas, fuenteTitulo, Brushes.Black, 30, 170)
+        End Using
     End Sub
 
     ''' <summary>
@@ -91,12 +93,15 @@ Public Class frmSalidasPeriodo
     Public Function escribir(ByRef e As PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
         Dim retorno As Boolean = limite < limiteTotal
         y = 230
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i = valor To limite - 1
-            documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & dgvProductos.Item(2, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    Presentacion: " & dgvProductos.Item(7, i).Value & "   Ubicacion: " & dgvProductos.Item(9, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 25)
-            documento.Graphics.DrawString("Fecha de Salida: " & dgvProductos.Item(5, i).Value & "    Cantidad: " & dgvProductos.Item(4, i).Value & "    Descripcion: " & dgvProductos.Item(6, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y + 50)
+            documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & dgvProductos.Item(2, i).Value, fuente, Brushes.Black, 30, y)
+            documento.Graphics.DrawString("Tipo: " & dgvProductos.Item(3, i).Value & "    Presentacion: " & dgvProductos.Item(7, i).Value & "   Ubicacion: " & dgvProductos.Item(9, i).Value, fuente, Brushes.Black, 30, y + 25)
+            documento.Graphics.DrawString("Fecha de Salida: " & dgvProductos.Item(5, i).Value & "    Cantidad: " & dgvProductos.Item(4, i).Value & "    Descripcion: " & dgvProductos.Item(6, i).Value, fuente, Brushes.Black, 30, y + 50)
             If conFoto Then
-                documento.Graphics.DrawImage(Image.FromStream(Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, i).Value)), 720, y - 5, 78, 78)
+                Using flujo As IO.Stream = Usuario.ObtenerImagenArticulo(dgvProductos.Item(0, i).Value), imagen As Image = Image.FromStream(flujo)
+                    documento.Graphics.DrawImage(imagen, 720, y - 5, 78, 78)
+                End Using
             End If
             documento.Graphics.DrawLine(Pens.Black, 30, y + 80, 800, y + 80)
             y = y + 100
@@ -104,6 +109,7 @@ Public Class frmSalidasPeriodo
                 retorno = False
             End If
         Next
+        End Using
         dato = limite - 1
         paginasF = paginasF + 1
         Return retorno

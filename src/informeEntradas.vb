@@ -66,11 +66,13 @@ Public Class informeEntradas
         ' drawing them after the rows does not overlap.
         Informes.crearEncabezado(documento, pagina)
 
-        documento.Graphics.DrawString("Listado de Entradas - " & dgvProductos.Rows.Count - 1, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
-        documento.Graphics.DrawString("No.", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 30, 200)
-        documento.Graphics.DrawString("Articulo", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 90, 200)
-        documento.Graphics.DrawString("Fecha Entrada", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 375, 200)
-        documento.Graphics.DrawString("Cantidad", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 650, 200)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold), fuenteColumna As New Font("Lucida Bright", 10, FontStyle.Bold)
+        documento.Graphics.DrawString("Listado de Entradas - " & dgvProductos.Rows.Count - 1, fuenteTitulo, Brushes.Black, 30, 170)
+        documento.Graphics.DrawString("No.", fuenteColumna, Brushes.Black, 30, 200)
+        documento.Graphics.DrawString("Articulo", fuenteColumna, Brushes.Black, 90, 200)
+        documento.Graphics.DrawString("Fecha Entrada", fuenteColumna, Brushes.Black, 375, 200)
+        documento.Graphics.DrawString("Cantidad", fuenteColumna, Brushes.Black, 650, 200)
+        End Using
     End Sub
     ''' <summary>
     ''' Draws rows valor to limite - 1, 30 units apart from y = 230. Returns False once row

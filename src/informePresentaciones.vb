@@ -53,18 +53,21 @@ Public Class informePresentaciones
         End If
 
         Informes.crearEncabezado(documento, pagina)
-        documento.Graphics.DrawString("Listado de Presentaciones - " & dgvProductos.Rows.Count - 1, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
-        documento.Graphics.DrawString("No.", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 30, 200)
-        documento.Graphics.DrawString("Nombre", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 400, 200)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold), fuenteColumna As New Font("Lucida Bright", 10, FontStyle.Bold)
+        documento.Graphics.DrawString("Listado de Presentaciones - " & dgvProductos.Rows.Count - 1, fuenteTitulo, Brushes.Black, 30, 170)
+        documento.Graphics.DrawString("No.", fuenteColumna, Brushes.Black, 30, 200)
+        documento.Graphics.DrawString("Nombre", fuenteColumna, Brushes.Black, 400, 200)
+        End Using
 
     End Sub
 
     Public Function escribir(ByRef e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
         Dim continuar As Boolean = limite < limiteTotal
         y = 230
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i As Integer = valor To limite - 1
-            documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, New Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 400, y)
+            documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, fuente, Brushes.Black, 30, y)
+            documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, fuente, Brushes.Black, 400, y)
             documento.Graphics.DrawLine(Pens.Black, 30, y + 20, 800, y + 20)
 
             If i = (limiteTotal - 1) Then
@@ -72,6 +75,7 @@ Public Class informePresentaciones
             End If
             y = y + 30
         Next
+        End Using
         dato = limite - 1
         paginasF = paginasF + 1
 

@@ -64,9 +64,11 @@ Public Class informeTipos
         ' title at 170 and the headings at 200.
         crearEncabezado(documento, pagina)
         ' & binds looser than -, so the row count minus one is what gets appended.
-        documento.Graphics.DrawString("Listado de Tipos - " & dgvProductos.Rows.Count - 1, New System.Drawing.Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
-        documento.Graphics.DrawString("No.", New System.Drawing.Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 30, 200)
-        documento.Graphics.DrawString("Nombre", New System.Drawing.Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 400, 200)
+        Using fuenteTitulo As New System.Drawing.Font("Lucida Bright", 15, FontStyle.Bold), fuenteColumna As New System.Drawing.Font("Lucida Bright", 10, FontStyle.Bold)
+        documento.Graphics.DrawString("Listado de Tipos - " & dgvProductos.Rows.Count - 1, fuenteTitulo, Brushes.Black, 30, 170)
+        documento.Graphics.DrawString("No.", fuenteColumna, Brushes.Black, 30, 200)
+        documento.Graphics.DrawString("Nombre", fuenteColumna, Brushes.Black, 400, 200)
+        End Using
     End Sub
 
     Function escribir(ByRef e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
@@ -74,9 +76,10 @@ Public Class informeTipos
         y = 230
         ' limite is exclusive: rows valor to limite - 1 are drawn, 30 units apart, each underlined
         ' 20 units below its text.
+        Using fuente As New System.Drawing.Font("Lucida Bright", 9, FontStyle.Regular)
         For i As Integer = valor To limite - 1 Step 1
-            documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, New System.Drawing.Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 30, y)
-            documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, New System.Drawing.Font("Lucida Bright", 9, FontStyle.Regular), Brushes.Black, 400, y)
+            documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, fuente, Brushes.Black, 30, y)
+            documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, fuente, Brushes.Black, 400, y)
             documento.Graphics.DrawLine(Pens.Black, 30, y + 20, 800, y + 20)
             ' Reaching the last data row ends the document.
             If i = limiteTotal - 1 Then
@@ -84,6 +87,7 @@ Public Class informeTipos
             End If
             y += 30
         Next
+        End Using
         dato = limite - 1
         paginasF += 1
         Return bool

@@ -63,9 +63,11 @@ Public Class informeUbicaciones
         End If
 
         crearEncabezado(documento, pagina)
-        documento.Graphics.DrawString("Listado de Ubicaciones - " & dgvProductos.Rows.Count - 1, New Font("Lucida Bright", 15, FontStyle.Bold), Brushes.Black, 30, 170)
-        documento.Graphics.DrawString("No.", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 30, 200)
-        documento.Graphics.DrawString("Nombre", New Font("Lucida Bright", 10, FontStyle.Bold), Brushes.Black, 400, 200)
+        Using fuenteTitulo As New Font("Lucida Bright", 15, FontStyle.Bold), fuenteColumna As New Font("Lucida Bright", 10, FontStyle.Bold)
+        documento.Graphics.DrawString("Listado de Ubicaciones - " & dgvProductos.Rows.Count - 1, fuenteTitulo, Brushes.Black, 30, 170)
+        documento.Graphics.DrawString("No.", fuenteColumna, Brushes.Black, 30, 200)
+        documento.Graphics.DrawString("Nombre", fuenteColumna, Brushes.Black, 400, 200)
+        End Using
 
     End Sub
 
