@@ -13,7 +13,9 @@ Public Class Fondo
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, pbVistaPrevia.Click
         Try
             If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                pbVistaPrevia.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                Dim anterior As System.Drawing.Image = pbVistaPrevia.Image
+                pbVistaPrevia.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+                If anterior IsNot Nothing Then anterior.Dispose()
                 rbPersonalizado.Checked = True
             End If
         Catch ex As Exception
@@ -29,10 +31,6 @@ Public Class Fondo
             ' cargarfondo loads rutaFondo itself.
             Dim destino As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "Background", "fondo.jpg")
             If OpenFileDialog1.FileName <> "" Then
-                ' The current background may be this very file, kept open by Image.FromFile.
-                Dim anterior As Image = frmPrincipal.BackgroundImage
-                frmPrincipal.BackgroundImage = Nothing
-                If anterior IsNot Nothing Then anterior.Dispose()
                 My.Computer.FileSystem.CopyFile(OpenFileDialog1.FileName, destino, True)
             End If
             ' Without a copied file cargarfondo falls back to Defecto.

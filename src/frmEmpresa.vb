@@ -10,7 +10,9 @@ Public Class frmEmpresa
     Public Sub cargarImagen()
         Try
             If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                pbLogo.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                Dim anterior As System.Drawing.Image = pbLogo.Image
+                pbLogo.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+                If anterior IsNot Nothing Then anterior.Dispose()
             End If
         Catch ex As Exception
             MsgBox("Archivo incorrecto", MsgBoxStyle.Exclamation, Text)

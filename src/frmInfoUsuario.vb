@@ -12,7 +12,9 @@ Public Class frmInfoUsuario
     Public Sub cargarImagen()
         Try
             If OpenFileDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                pbImagenUsuario.Image = System.Drawing.Image.FromFile(OpenFileDialog2.FileName)
+                Dim anterior As System.Drawing.Image = pbImagenUsuario.Image
+                pbImagenUsuario.Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog2.FileName)))
+                If anterior IsNot Nothing Then anterior.Dispose()
             End If
         Catch ex As Exception
             MsgBox("Archivo incorrecto", MsgBoxStyle.Exclamation, Me.Text)
