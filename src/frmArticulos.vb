@@ -228,6 +228,7 @@ Public Class frmArticulos
                 ' The same order applies here: read the name before cargarForm replaces the rows.
                 Conexion.insertarhistorial("Elimino el Articulo (" & dgvArticulos.Item(2, dgvArticulos.CurrentRow.Index).Value & ")")
                 cargarForm()
+                frmPrincipal.estadisticas()
             Else
                 MsgBox("No se pudo eliminar el Articulo", MsgBoxStyle.Exclamation, Me.Text)
             End If
