@@ -20,7 +20,8 @@ Public Class ArreglosTests
     End Sub
 
     ' El "Imprimir" del menú contextual de la lista hace lo que el botón Imprimir; el Imprimir de la
-    ' vista previa manda luego las páginas a la impresora, a la escala del papel, y no otra vez a la vista previa.
+    ' vista previa manda luego las páginas a la impresora, a la escala del papel, y no otra vez a la vista previa;
+    ' dos copias pedidas son dos copias impresas.
     <Fact>
     Public Sub ImprimirDelMenuContextualAbreElInformeQueVaALaImpresora()
         Dim formas = MinoDor.My.MyProject.Forms
@@ -33,9 +34,11 @@ Public Class ArreglosTests
         Assert.True(formas.informeTipos.Visible)
         Dim vistaPrevia As New List(Of Boolean)
         Dim archivo = IO.Path.Combine(IO.Path.GetTempPath(), "informeTipos" & sufijo & ".ps")
-        Dim ancho As Integer
+        Dim ancho, copias As Integer
+        formas.informeTipos.PrintDocument1.PrinterSettings.Copies = 2
         AddHandler formas.informeTipos.PrintDocument1.BeginPrint, Sub(s, e)
                                                                     Dim ajustes = CType(s, PrintDocument).PrinterSettings
+                                                                    copias += ajustes.Copies
                                                                     ajustes.PrintToFile = True : ajustes.PrintFileName = archivo
                                                                 End Sub
         AddHandler formas.informeTipos.PrintDocument1.PrintPage, Sub(s, e)
@@ -45,6 +48,7 @@ Public Class ArreglosTests
         Assert.Empty(Dialogos.Aceptar(Sub() formas.informeTipos.Button1.PerformClick()))
         Assert.NotEmpty(vistaPrevia)
         Assert.DoesNotContain(True, vistaPrevia)
+        Assert.Equal(2, copias)
         ' En la página impresa (en puntos) las líneas del encabezado, que llegan a x 800 (centésimas de
         ' pulgada), acaban en 576 puntos, antes del borde del papel: lo que llega al borde se ha cortado.
         Dim caja = IO.File.ReadLines(archivo).First(Function(l) l.StartsWith("%%BoundingBox:")).Split(" "c)
