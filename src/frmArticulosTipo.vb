@@ -91,7 +91,7 @@ Public Class frmArticulosTipo
         y = 230
 
         'Escribir los articulos
-        Dim fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i = valor To limite - 1
             ' These indices fix the grid layout: 0 number, 1 barcode, 2 name, 3 type, 4 quantity,
             ' 5 description, 6 presentation, 8 location.
@@ -124,7 +124,7 @@ Public Class frmArticulosTipo
             If i = limiteTotal - 1 Then ban = False
 
         Next
-        fuente.Dispose()
+        End Using
         ' Together with the increment in PrintPage, this leaves dato at limite, so the next page
         ' starts on the first row not yet drawn. Changing either step alone repeats or skips a
         ' row.

@@ -74,7 +74,7 @@ Public Class frmArticulosUbicacion
   Function escribir(ByRef e As Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
     Dim condicion As Boolean = limiteTotal > 0
     y = 230
-    Dim fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
+    Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
 
     For i As Integer = valor To limite - 1
       documento.Graphics.DrawString("Articulo No. " & dgvProductos.Item(0, i).Value & "    Cod. Barras: " & dgvProductos.Item(1, i).Value & "   Nombre: " & (dgvProductos.Item(2, i).Value), fuente, Brushes.Black, 30, y)
@@ -94,7 +94,7 @@ Public Class frmArticulosUbicacion
       End If
 
     Next
-    fuente.Dispose()
+    End Using
     dato = limite - 1
     paginasF += 1
     Return condicion

@@ -78,7 +78,7 @@ Public Class informeUbicaciones
     Public Function escribir(ByRef e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
         Dim continuar As Boolean = limite < limiteTotal
         y = 230
-        Dim fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
+        Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
         For i As Integer = valor To limite - 1
             documento.Graphics.DrawString(dgvProductos.Item(0, i).Value, fuente, Brushes.Black, 30, y)
             documento.Graphics.DrawString(dgvProductos.Item(1, i).Value, fuente, Brushes.Black, 400, y)
@@ -91,7 +91,7 @@ Public Class informeUbicaciones
             End If
             y = y + 30
         Next
-        fuente.Dispose()
+        End Using
         ' Together with the increment after the call in PrintPage, this makes the next page start
         ' at index limite, the row right after the last one drawn.
         dato = limite - 1
