@@ -72,7 +72,7 @@ Public Class frmArticulosUbicacion
   ''' has been drawn, which ends the document.
   ''' </summary>
   Function escribir(ByRef e As Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-    Dim condicion As Boolean = limiteTotal > 0
+    Dim condicion As Boolean = limite < limiteTotal
     y = 230
     Using fuente As New Font("Lucida Bright", 9, FontStyle.Regular)
 

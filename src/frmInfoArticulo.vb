@@ -84,8 +84,8 @@ Public Class frmInfoArticulo
 
     Private Sub btnAceptar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAceptar.Click
         Try
-            ' Combo ids are copied into fields before the worker starts, and DoWork uses these
-            ' copies. A SelectedValue of Nothing becomes 0.
+            ' Combo ids and texts are copied into fields before the worker starts, and DoWork uses
+            ' these copies. A SelectedValue of Nothing becomes 0.
             idUbicacion = cbUbicacion.SelectedValue
             idTipo = cbTipo.SelectedValue
             idPresentacion = cbPresentacion.SelectedValue

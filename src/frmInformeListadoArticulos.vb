@@ -50,8 +50,7 @@ Public Class frmInformeListadoArticulos
         If dato + filas < limiteTotal Then
             e.HasMorePages = escribir(e, dato, dato + Informes.filas) ' Invocamos al método que se encargará de escribir las instrucciones a imprimir
         Else
-            escribir(e, dato, dato + (limiteTotal - dato)) 'Invocamos al método que se encargará de escribir las instrucciones a imprimir
-            e.HasMorePages = False
+            e.HasMorePages = escribir(e, dato, dato + (limiteTotal - dato)) 'Invocamos al método que se encargará de escribir las instrucciones a imprimir
         End If
 
         dato += 1
@@ -82,7 +81,7 @@ Public Class frmInformeListadoArticulos
     ''' at limiteTotal - 1 is drawn, which ends the document.
     ''' </summary>
     Function escribir(ByRef e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim VComprobantes As Boolean = True
+        Dim VComprobantes As Boolean = limite < limiteTotal
 
         Dim i As Integer
 

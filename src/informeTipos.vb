@@ -53,8 +53,7 @@ Public Class informeTipos
             e.HasMorePages = escribir(e, dato, dato + filas)
         Else
             ' The last page is clamped so drawing stops at limiteTotal.
-            escribir(e, dato, dato + (limiteTotal - dato))
-            e.HasMorePages = False
+            e.HasMorePages = escribir(e, dato, dato + (limiteTotal - dato))
         End If
         ' escribir leaves dato at limite - 1, and adding one starts the next page at limite. For
         ' example, rows 0 to 19 leave dato at 19, and the next page starts at 20.
@@ -72,7 +71,7 @@ Public Class informeTipos
     End Sub
 
     Function escribir(ByRef e As System.Drawing.Printing.PrintPageEventArgs, ByVal valor As Integer, ByVal limite As Integer)
-        Dim bool As Boolean = True
+        Dim bool As Boolean = limite < limiteTotal
         y = 230
         ' limite is exclusive: rows valor to limite - 1 are drawn, 30 units apart, each underlined
         ' 20 units below its text.
