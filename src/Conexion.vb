@@ -210,7 +210,7 @@ Public Class Conexion
         cn.Open()
         Dim cm As New SqlCommand
         cm.Connection = cn
-        cm.CommandText = "Select contrasena From usuario Where nombreUsuario like @nombreUsuario"
+        cm.CommandText = "Select contrasena From usuario Where nombreUsuario = @nombreUsuario"
         cm.Parameters.AddWithValue("@nombreUsuario", nombreUsuario & "")
         Dim resultado As String = cm.ExecuteScalar
         cn.Close()
@@ -221,7 +221,7 @@ Public Class Conexion
             Dim cn As New SqlConnection
             cn.ConnectionString = cadenaConexion
             cn.Open()
-            Dim cadenaSQL = "select idUsuario,nombreUsuario,usuario.idPerfil,perfil.nombrePerfil,nombreCompleto,contrasena,telefono,correo from usuario inner join perfil on usuario.idPerfil=perfil.idPerfil where nombreUsuario like @nombreUsuario"
+            Dim cadenaSQL = "select idUsuario,nombreUsuario,usuario.idPerfil,perfil.nombrePerfil,nombreCompleto,contrasena,telefono,correo from usuario inner join perfil on usuario.idPerfil=perfil.idPerfil where nombreUsuario = @nombreUsuario"
             Dim da As New SqlDataAdapter
             Dim dt As New DataTable
             da = New SqlDataAdapter(cadenaSQL, cn)

@@ -15,8 +15,8 @@ Public Class StartupTests
     End Sub
 
     ' Crea el usuario con frmNuevoUsuario; su botón Siguiente abre frmLogin.
-    Private Function CrearUsuario(ByVal clave As String) As String
-        Dim nombre As String = "u" & Guid.NewGuid().ToString("N").Substring(0, 8)
+    Private Function CrearUsuario(ByVal clave As String, Optional ByVal nombre As String = Nothing) As String
+        If nombre Is Nothing Then nombre = "u_" & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim f = MinoDor.My.MyProject.Forms.frmNuevoUsuario
         f.Show()
         f.txtUsuarioP.Text = nombre
@@ -51,6 +51,8 @@ Public Class StartupTests
     Public Sub LoginCorrectoCargaUsuarioYPermisos()
         Evaluacion(Now.AddDays(10).ToString())
         Dim nombre As String = CrearUsuario("clave1")
+        ' El _ del nombre no es un comodín: otra cuenta cuyo nombre encaja no entra en su lugar.
+        CrearUsuario("clave1", nombre.Replace("_", "x"))
         Assert.Empty(Entrar(nombre, "clave1"))
         Assert.Equal(nombre, Usuario.nombreUsuario)
         Assert.Equal(CInt(True), Permisos.editarPermisos)
