@@ -1050,7 +1050,7 @@ Public Class Conexion
         Dim cm As New SqlCommand
         cm.Connection = cn
         cm.CommandText = "select max(fechaVenta) from venta"
-        Dim resultado As String = cm.ExecuteScalar
+        Dim resultado As String = cm.ExecuteScalar & ""
         cn.Close()
         Return resultado
     End Function
@@ -1061,7 +1061,7 @@ Public Class Conexion
         Dim cm As New SqlCommand
         cm.Connection = cn
         cm.CommandText = "select min(fechaVenta) from venta"
-        Dim resultado As String = cm.ExecuteScalar
+        Dim resultado As String = cm.ExecuteScalar & ""
         cn.Close()
         Return resultado
     End Function
@@ -1073,7 +1073,7 @@ Public Class Conexion
         Dim cm As New SqlCommand
         cm.Connection = cn
         cm.CommandText = "select max(fechaCompra) from compra"
-        Dim resultado As String = cm.ExecuteScalar
+        Dim resultado As String = cm.ExecuteScalar & ""
         cn.Close()
         Return resultado
     End Function
@@ -1084,7 +1084,7 @@ Public Class Conexion
         Dim cm As New SqlCommand
         cm.Connection = cn
         cm.CommandText = "select min(fechaCompra) from compra"
-        Dim resultado As String = cm.ExecuteScalar
+        Dim resultado As String = cm.ExecuteScalar & ""
         cn.Close()
         Return resultado
     End Function
