@@ -231,6 +231,7 @@ Public Class frmImportarExcel
             End If
             If bGuardado Then lblInfoimport.Text = "Datos guardados"
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
 

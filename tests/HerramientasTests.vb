@@ -75,6 +75,13 @@ Public Class HerramientasTests
         Assert.NotEqual(0, Id("Producto", "Producto", "A" & u))
         Assert.NotEqual(0, Id("Tipo", "Tipo", "T" & u))
         Assert.Equal("Importo datos desde Excel (" & archivo & ")", UltimoHistorial())
+        ' Una fila con el tipo vacío no se puede leer: el asistente lo avisa en lugar de parar en silencio.
+        frmImportarExcel.LibroExcel = Libro({"Codigo", "Nombre", "Tipo", "Cantidad", "Descripcion", "Presentacion", "Ubicacion"}, {"D" & u, "B" & u, "", "7", "", "P" & u, "U" & u})
+        Using w As New frmImportarExcel
+            w.Show()
+            w.Button1.PerformClick()
+            Assert.NotEmpty(Dialogos.Responder(Sub() w.btnSig.PerformClick()))
+        End Using
     End Sub
 
     ' Las filas que ya existen quedan listadas como error; sin ninguna fila guardada no hay "Datos guardados" ni historial.
